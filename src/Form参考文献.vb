@@ -1,0 +1,3 @@
+Public Class Form参考文献
+
+End Class
