@@ -1,8 +1,9 @@
+Imports System.Reflection
 Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' Helpers the tests share: a fresh database made from the shipped script, and the message boxes
-''' a step shows, answered and read.
+''' Helpers the tests share: a fresh database made from the shipped script, the program's own start
+''' window, the message boxes a step shows (read and answered), and what the windows show.
 ''' </summary>
 Public Module Program
 
@@ -13,19 +14,28 @@ Public Module Program
     Public Sub NewDatabase(Optional sql As String = "")
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
-        Dim script As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "薬膳.sql"))
+        Module薬膳食材検索.FilePath = folder
         Using db As New SqliteConnection("Data Source=" & IO.Path.Combine(folder, "薬膳.mdb"))
             db.Open()
             Using c As SqliteCommand = db.CreateCommand()
-                c.CommandText = script & sql
+                c.CommandText = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "薬膳.sql")) & sql
                 c.ExecuteNonQuery()
             End Using
         End Using
-        Module薬膳食材検索.FilePath = folder
     End Sub
 
     ''' <summary>
-    ''' The rows of a query on the current database, each row's columns joined with "|".
+    ''' An INSERT of one food, in the food group of its ID so that the searches list foods in ID
+    ''' order; the fields left out hold 未入力, as the editors leave them.
+    ''' </summary>
+    Public Function Food(id As Integer, name As String, 性味 As String, 適応弁証名 As String, Optional 禁忌弁証名 As String = "未入力",
+                         Optional 適応病名 As String = "未入力", Optional 適応症状 As String = "未入力") As String
+        Return String.Format("INSERT INTO 食材データ VALUES ({0}, {0}, '{1}', 'よみ', '{2}', '脾', '未入力', '{3}', '{4}', '{5}', '{6}', '未入力');",
+                             id, name, 性味, 適応弁証名, 適応症状, 適応病名, 禁忌弁証名)
+    End Function
+
+    ''' <summary>
+    ''' Runs SQL on the current database and returns the rows, each row's columns joined with "|".
     ''' </summary>
     Public Function Rows(sql As String) As List(Of String)
         Dim result As New List(Of String)
@@ -44,6 +54,16 @@ Public Module Program
     End Function
 
     ''' <summary>
+    ''' The start window as the program shows it: the default instance that the other windows bring
+    ''' back.
+    ''' </summary>
+    Public Function StartWindow() As 表紙_薬膳食材検索方法の選択
+        Dim start As 表紙_薬膳食材検索方法の選択 = Global.YakuzenDotNet_Ver3.My.MyProject.Forms.表紙_薬膳食材検索方法の選択
+        start.Show()
+        Return start
+    End Function
+
+    ''' <summary>
     ''' Runs a step; each message box it shows is read and answered with the given button.
     ''' </summary>
     Public Function Messages(stepToRun As Action, Optional answer As DialogResult = DialogResult.OK) As List(Of String)
@@ -54,7 +74,7 @@ Public Module Program
             Sub()
                 For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If box.GetType().Name = "MessageBoxForm" AndAlso seen.Add(box) Then
-                        texts.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                        texts.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                         box.DialogResult = answer
                     End If
                 Next
@@ -69,9 +89,53 @@ Public Module Program
     End Function
 
     ''' <summary>
-    ''' Closes every window a test left open.
+    ''' Sets the cold/heat button, checks the patterns (joined with ･) and, if all is set, asks for
+    ''' foods that hold every pattern; both search windows name these controls alike.
+    ''' </summary>
+    Public Sub Choose(form As Form, temperature As String, patterns As String, Optional all As Boolean = False)
+        If temperature <> "" Then CType(form.Controls.Find("RadioButton" & temperature, True)(0), RadioButton).Checked = True
+        For Each pattern As String In patterns.Split({"･"c}, StringSplitOptions.RemoveEmptyEntries)
+            CType(form.Controls.Find("CheckBox" & pattern, True)(0), CheckBox).Checked = True
+        Next
+        If all Then CType(form.Controls.Find("RadioButtonAndOr2", True)(0), RadioButton).Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' One column of a grid's filled rows (the last row is the grid's blank new row).
+    ''' </summary>
+    Public Function Column(grid As DataGridView, index As Integer) As String()
+        Return Enumerable.Range(0, grid.RowCount - 1).Select(Function(row) CStr(grid.Item(index, row).Value)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' A user's click on a row of a grid.
+    ''' </summary>
+    Public Sub ClickRow(grid As DataGridView, row As Integer)
+        grid.CurrentCell = grid.Item(0, row)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ''' <summary>
+    ''' Runs a print step and returns the new PDF that the cups-pdf printer writes to ~/PDF, or
+    ''' Nothing if none comes within half a minute.
+    ''' </summary>
+    Public Function NewPdf(printStep As Action) As String
+        Dim folder As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before As String() = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {})
+        printStep()
+        For n As Integer = 1 To 100
+            Threading.Thread.Sleep(300)
+            Dim made As String = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {}).Except(before).FirstOrDefault()
+            If made IsNot Nothing AndAlso New IO.FileInfo(made).Length > 0 Then Return made
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Closes every window a test left open and the program's connection.
     ''' </summary>
     Public Sub CloseAll()
+        Module薬膳食材検索.cn.Close()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
