@@ -29,9 +29,9 @@ Public Module Program
     ''' order; the fields left out hold 未入力, as the editors leave them.
     ''' </summary>
     Public Function Food(id As Integer, name As String, 性味 As String, 適応弁証名 As String, Optional 禁忌弁証名 As String = "未入力",
-                         Optional 適応病名 As String = "未入力", Optional 適応症状 As String = "未入力") As String
-        Return String.Format("INSERT INTO 食材データ VALUES ({0}, {0}, '{1}', 'よみ', '{2}', '脾', '未入力', '{3}', '{4}', '{5}', '{6}', '未入力');",
-                             id, name, 性味, 適応弁証名, 適応症状, 適応病名, 禁忌弁証名)
+                         Optional 適応病名 As String = "未入力", Optional 適応症状 As String = "未入力", Optional 検索 As String = "よみ") As String
+        Return String.Format("INSERT INTO 食材データ VALUES ({0}, {0}, '{1}', '{7}', '{2}', '脾', '未入力', '{3}', '{4}', '{5}', '{6}', '未入力');",
+                             id, name, 性味, 適応弁証名, 適応症状, 適応病名, 禁忌弁証名, 検索)
     End Function
 
     ''' <summary>
@@ -61,6 +61,13 @@ Public Module Program
         Dim start As 表紙_薬膳食材検索方法の選択 = Global.YakuzenDotNet_Ver3.My.MyProject.Forms.表紙_薬膳食材検索方法の選択
         start.Show()
         Return start
+    End Function
+
+    ''' <summary>
+    ''' Whether the start window shows now.
+    ''' </summary>
+    Public Function StartVisible() As Boolean
+        Return Global.YakuzenDotNet_Ver3.My.MyProject.Forms.表紙_薬膳食材検索方法の選択.Visible
     End Function
 
     ''' <summary>
@@ -116,6 +123,25 @@ Public Module Program
     End Sub
 
     ''' <summary>
+    ''' Lets the windows run (their timers too) until the condition holds, for ten seconds at most.
+    ''' </summary>
+    Public Sub WaitFor(condition As Func(Of Boolean))
+        Dim give As Date = Now.AddSeconds(10)
+        While Not condition() AndAlso Now < give
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(condition())
+    End Sub
+
+    ''' <summary>
+    ''' A user's Enter key in a text box.
+    ''' </summary>
+    Public Sub PressEnter(box As TextBox)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(Keys.Enter))})
+    End Sub
+
+    ''' <summary>
     ''' Runs a print step and returns the new PDF that the cups-pdf printer writes to ~/PDF, or
     ''' Nothing if none comes within half a minute.
     ''' </summary>
@@ -132,10 +158,12 @@ Public Module Program
     End Function
 
     ''' <summary>
-    ''' Closes every window a test left open and the program's connection.
+    ''' Closes every window a test left open (a new registration waits hidden), and the program's
+    ''' connection.
     ''' </summary>
     Public Sub CloseAll()
         Module薬膳食材検索.cn.Close()
+        If clone食材の新規登録 IsNot Nothing Then clone食材の新規登録.Dispose()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
