@@ -52,7 +52,7 @@ Public Class EditingTests
     Public Sub Job9_HiraganaFindsFoodsWhoseFieldsAreCorrectedThroughTheirEditorsSavedAndDeleted()
         NewDatabase(Foods)
         Dim search = HiraganaSearch("だい")
-        Assert.Equal({"ダイコン|野菜類", "ダイズ|豆類"}, Enumerable.Range(0, 2).Select(Function(r) Column(search.DataGridViewひらがな検索結果表示, 0)(r) & "|" & Column(search.DataGridViewひらがな検索結果表示, 11)(r)).OrderBy(Function(s) s))
+        Assert.Equal({"ダイコン|野菜類", "ダイズ|豆類"}, Column(search.DataGridViewひらがな検索結果表示, 0).Zip(Column(search.DataGridViewひらがな検索結果表示, 11), Function(name, group) name & "|" & group).OrderBy(Function(row) row))
 
         ClickRow(search.DataGridViewひらがな検索結果表示, Array.IndexOf(Column(search.DataGridViewひらがな検索結果表示, 0), "ダイコン"))
         search.Button変更食材名.PerformClick()

@@ -41,10 +41,7 @@ Public Class MenuTests
         Try
             Dim shown = Messages(Sub() StartWindow().Web版薬膳ToolStripMenuItem.PerformClick())
             Assert.Contains("Web版薬膳を公開しています", Assert.Single(shown))
-            For n As Integer = 1 To 50
-                If IO.File.Exists(record) AndAlso New IO.FileInfo(record).Length > 0 Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
+            WaitFor(Function() IO.File.Exists(record) AndAlso New IO.FileInfo(record).Length > 0)
             Assert.Equal("http://yakuzen.example/yakuzen/index.htm", IO.File.ReadAllText(record).Trim())
         Finally
             Environment.SetEnvironmentVariable("PATH", path)
