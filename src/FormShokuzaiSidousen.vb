@@ -9,8 +9,10 @@ Public Class Form食材指導箋
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Hidden before capture because the print is a copy of the form's on-screen pixels.
+        ' Hidden and repainted before capture because the print is a copy of the form's on-screen
+        ' pixels.
         Button1.Visible = False
+        Me.Refresh()
         Me.PrintForm(Me)
         Me.Close()
         Module薬膳食材検索.g食材指導箋弁証弁証と病名症状から = Nothing
@@ -27,15 +29,19 @@ Public Class Form食材指導箋
         Dim pd As New PrintDocument
         ' 印刷ページを指定するイベントハンドラの追加
         AddHandler pd.PrintPage, AddressOf PrintDocument1_PrintPage
-        ' 印刷の実行
-        pd.Print()
-        ' 解放
-        memoryImage.Dispose()
+        Try
+            ' 印刷の実行
+            pd.Print()
+        Finally
+            ' 解放
+            memoryImage.Dispose()
+            pd.Dispose()
+        End Try
 
     End Sub
 
     ''' <summary>
-    ''' Set by PrintForm, read by the PrintPage handler, and disposed once Print returns.
+    ''' Set by PrintForm, read by the PrintPage handler, and disposed once Print returns or fails.
     ''' </summary>
     Private memoryImage As Bitmap
 

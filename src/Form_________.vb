@@ -3,9 +3,10 @@ Imports System.drawing.Printing
 Public Class Form食材指導箋弁証のみ
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Hide the button first. The capture copies on-screen pixels, so the button would
-        ' otherwise appear on the printout.
+        ' Hide the button first and repaint the form. The capture copies on-screen pixels, so the
+        ' button would otherwise appear on the printout.
         Button1.Visible = False '印刷禁止
+        Me.Refresh()
         PrintForm(Me)
         Me.Close()
         Module薬膳食材検索.g食材指導箋弁証のみ = Nothing
@@ -23,11 +24,14 @@ Public Class Form食材指導箋弁証のみ
         Dim pd As New System.Drawing.Printing.PrintDocument()
         '印刷するときに呼び出されるイベントハンドラを追加
         AddHandler pd.PrintPage, AddressOf Me.PrintDocument1_PrintPage
-        '印刷
-        pd.Print()
-
-        'Bitmapオブジェクトの後始末
-        memoryImage.Dispose()
+        Try
+            '印刷
+            pd.Print()
+        Finally
+            'Bitmapオブジェクトの後始末
+            memoryImage.Dispose()
+            pd.Dispose()
+        End Try
     End Sub
 
     Private Const SRCCOPY As Integer = &HCC0020

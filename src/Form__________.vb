@@ -651,7 +651,7 @@ NextInStanceOfWhile:
         If RadioButton涼.Checked = True Then 寒熱 = "寒熱は「涼」で、「"
         If RadioButton平.Checked = True Then 寒熱 = "寒熱は「平」で、「"
         If RadioButton温.Checked = True Then 寒熱 = "寒熱は「温」で、「"
-        If RadioButton熱.Checked = True Then 寒熱 = "寒熱は「熱 」で、「"
+        If RadioButton熱.Checked = True Then 寒熱 = "寒熱は「熱」で、「"
 
         ' Names are joined with the half-width dot, in the same order the checkboxes are tested in
         ' the searches.
@@ -857,12 +857,13 @@ NextInStanceOfWhile:
 
     ''' <summary>
     ''' Uses the current cell's row rather than e.RowIndex. Column 4 holds the ID written by
-    ''' DataGridViewに値を登録.
+    ''' DataGridViewに値を登録. No row, or the blank new row at the bottom, holds no food.
     ''' </summary>
     Private Sub DataGridView八綱弁証検索結果_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView八綱弁証検索結果.CellClick
 
         Dim X As Integer = DataGridView八綱弁証検索結果.CurrentCellAddress.X
         Dim Y As Integer = DataGridView八綱弁証検索結果.CurrentCellAddress.Y
+        If Y < 0 OrElse DataGridView八綱弁証検索結果.Rows(Y).IsNewRow Then Exit Sub
 
         食材ID = DataGridView八綱弁証検索結果.Item(4, Y).Value
         ' 食材ID is assigned before Form食材データ表示 is created; keep that order if the new form reads it
@@ -876,6 +877,7 @@ NextInStanceOfWhile:
 
         Dim X As Integer = DataGridView八綱弁証禁忌検索結果.CurrentCellAddress.X
         Dim Y As Integer = DataGridView八綱弁証禁忌検索結果.CurrentCellAddress.Y
+        If Y < 0 OrElse DataGridView八綱弁証禁忌検索結果.Rows(Y).IsNewRow Then Exit Sub
 
         食材ID = DataGridView八綱弁証禁忌検索結果.Item(4, Y).Value
         ' 食材ID is assigned from column 4 before Form食材データ表示 is created, as in the suitable-list

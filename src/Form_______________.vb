@@ -240,25 +240,25 @@ NEXT食品:
             登録症状3 = ComboBox症状3.Text
         End If
 
-        If InStr(reader("適応病名"), 登録病名1) > 0 Or InStr(reader("適応病名"), 登録病名2) > 0 Or
-           InStr(reader("適応症状"), 登録症状1) > 0 Or InStr(reader("適応症状"), 登録症状2) > 0 Or InStr(reader("適応症状"), 登録症状3) > 0 Then
+        If InStr(GF(reader("適応病名")), 登録病名1) > 0 Or InStr(GF(reader("適応病名")), 登録病名2) > 0 Or
+           InStr(GF(reader("適応症状")), 登録症状1) > 0 Or InStr(GF(reader("適応症状")), 登録症状2) > 0 Or InStr(GF(reader("適応症状")), 登録症状3) > 0 Then
 
             ' The matched names are joined with a space for display. For example, if only 病名2
             ' matches, the cell gets the leading space plus 病名2.
-            If InStr(reader("適応病名"), 登録病名1) > 0 Then
+            If InStr(GF(reader("適応病名")), 登録病名1) > 0 Then
                 登録病名0 = 登録病名1
             End If
-            If InStr(reader("適応病名"), 登録病名2) > 0 Then
+            If InStr(GF(reader("適応病名")), 登録病名2) > 0 Then
                 登録病名0 = 登録病名0 & " " & 登録病名2
             End If
 
-            If InStr(reader("適応症状"), 登録症状1) > 0 Then
+            If InStr(GF(reader("適応症状")), 登録症状1) > 0 Then
                 登録症状a = 登録症状1
             End If
-            If InStr(reader("適応症状"), 登録症状2) > 0 Then
+            If InStr(GF(reader("適応症状")), 登録症状2) > 0 Then
                 登録症状a = 登録症状a & " " & 登録症状2
             End If
-            If InStr(reader("適応症状"), 登録症状3) > 0 Then
+            If InStr(GF(reader("適応症状")), 登録症状3) > 0 Then
                 登録症状a = 登録症状a & " " & 登録症状3
             End If
 
@@ -272,9 +272,9 @@ NEXT食品:
             DataGridView病名症状検索結果.Item(4, K).Value = 登録症状a
             DataGridView病名症状検索結果.Item(5, K).Value = reader("注意点")
             DataGridView病名症状検索結果.Item(6, K).Value = reader("ID")
-            ' Lets the grid repaint during a long scan. Clicks are also processed here, while the
-            ' reader is still open.
-            System.Windows.Forms.Application.DoEvents()
+            ' Lets the grid repaint during a long scan. Only the grid is painted: clicks are not
+            ' processed while the shared reader is open.
+            DataGridView病名症状検索結果.Refresh()
             K = K + 1
         End If
     End Sub
@@ -723,6 +723,8 @@ Check寒熱禁忌Next食品:
         ' Column 4 is Column禁忌ID in designer order. Reordering the grid columns would change which
         ' food opens.
         Y = DataGridView八綱弁証禁忌検索結果.CurrentCellAddress.Y
+        ' No row, or the blank new row at the bottom, holds no food.
+        If Y < 0 OrElse DataGridView八綱弁証禁忌検索結果.Rows(Y).IsNewRow Then Exit Sub
         食材ID = DataGridView八綱弁証禁忌検索結果.Item(4, Y).Value
 
         clone食材データ表示 = New Form食材データ表示
@@ -737,6 +739,7 @@ Check寒熱禁忌Next食品:
         X = DataGridView病名症状検索結果.CurrentCellAddress.X
         ' Column 6 is Column病人ID in designer order.
         Y = DataGridView病名症状検索結果.CurrentCellAddress.Y
+        If Y < 0 OrElse DataGridView病名症状検索結果.Rows(Y).IsNewRow Then Exit Sub
         食材ID = DataGridView病名症状検索結果.Item(6, Y).Value
 
         clone食材データ表示 = New Form食材データ表示
@@ -770,7 +773,7 @@ Check寒熱禁忌Next食品:
             W弁証名1 = "寒熱は「温」で、「"
         End If
         If RadioButton熱.Checked = True Then
-            W弁証名1 = "寒熱は「熱 」で、「"
+            W弁証名1 = "寒熱は「熱」で、「"
         End If
 
         ' The checked patterns are joined with ･ in fixed checkbox order, not in the order they

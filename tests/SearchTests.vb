@@ -54,8 +54,11 @@ Public Class SearchTests
 
     <Fact>
     Public Sub Job3_ClickingAResultRowShowsThatFoodWithUnfilledFieldsBlank()
-        NewDatabase(Mixed)
+        NewDatabase(Mixed & "UPDATE 食材データ SET 食品機能 = NULL, 注意点 = NULL WHERE ID = 1;")
         Dim search = PatternSearch("寒", "気虚")
+        clone食材データ表示 = Nothing
+        ClickRow(search.DataGridView八綱弁証検索結果, 2)
+        Assert.Null(clone食材データ表示)
 
         ClickRow(search.DataGridView八綱弁証検索結果, 0)
         Dim detail As Form食材データ表示 = clone食材データ表示
@@ -64,7 +67,10 @@ Public Class SearchTests
                       detail.Label適応弁証名.Text, detail.Label禁忌弁証名.Text, detail.TextBox注意点.Text})
 
         ClickRow(search.DataGridView八綱弁証禁忌検索結果, 1)
-        Assert.Equal("ネギ", clone食材データ表示.Label食品名.Text)
+        detail = clone食材データ表示
+        ClickRow(search.DataGridView八綱弁証禁忌検索結果, 2)
+        Assert.Same(detail, clone食材データ表示)
+        Assert.Equal("ネギ", detail.Label食品名.Text)
     End Sub
 
     <Fact>
@@ -84,7 +90,8 @@ Public Class SearchTests
     <Fact>
     Public Sub Job5_DiseaseSearchListsTheFoodsWhoseDiseaseOrSymptomMatches()
         NewDatabase(Terms & Food(1, "ダイコン", "涼･甘", "気虚", 適応病名:="高血圧") & Food(2, "ショウガ", "微温･辛", "気虚", 適応症状:="冷え･悪寒") &
-                    Food(3, "キャベツ", "平･甘", "気虚", 適応病名:="胃炎") & Food(4, "ゴボウ", "寒･苦", "気虚", 禁忌弁証名:="気虚", 適応病名:="高血圧"))
+                    Food(3, "キャベツ", "平･甘", "気虚", 適応病名:="胃炎") & Food(4, "ゴボウ", "寒･苦", "気虚", 禁忌弁証名:="気虚", 適応病名:="高血圧") &
+                    "UPDATE 食材データ SET 適応症状 = NULL WHERE ID = 1; UPDATE 食材データ SET 適応病名 = NULL WHERE ID = 2;")
         StartWindow().Button寒熱八綱弁証と病名症状から.PerformClick()
         Dim search As Form寒熱八綱弁証と病名症状から検索 = clone寒熱八綱弁証と病名症状から検索
         Choose(search, "平", "気虚")
@@ -94,14 +101,22 @@ Public Class SearchTests
         Assert.Equal({"冷え"}, search.ComboBox症状3.Items.Cast(Of String))
         search.ComboBox病名1.SelectedIndex = 0
         search.ComboBox症状1.SelectedIndex = 0
+        ' A click on another department while the search reads the foods must not cut it short.
+        Dim click As New Timer With {.Interval = 1}
+        AddHandler click.Tick, Sub() search.ListBox診療科.SelectedIndex = 3
+        click.Start()
         search.Button病名症状選択.PerformClick()
+        click.Dispose()
 
         Assert.Equal({"ダイコン", "ショウガ"}, Column(search.DataGridView病名症状検索結果, 0))
         Assert.Equal({"高血圧", ""}, Column(search.DataGridView病名症状検索結果, 3))
         Assert.Equal({"", "冷え"}, Column(search.DataGridView病名症状検索結果, 4))
         Assert.Equal({"ゴボウ"}, Column(search.DataGridView八綱弁証禁忌検索結果, 0))
         ClickRow(search.DataGridView病名症状検索結果, 1)
-        Assert.Equal("ショウガ", clone食材データ表示.Label食品名.Text)
+        Dim detail As Form食材データ表示 = clone食材データ表示
+        ClickRow(search.DataGridView病名症状検索結果, 2)
+        Assert.Same(detail, clone食材データ表示)
+        Assert.Equal("ショウガ", detail.Label食品名.Text)
 
         search.ButtonClear.PerformClick()
         Assert.Equal({"", ""}, {search.ComboBox病名1.Text, search.ComboBox症状1.Text})
