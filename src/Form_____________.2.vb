@@ -38,6 +38,7 @@ Partial Public Class Form食材データの登録_訂正削除
                     currentmaxidnumber = reader.Item("ID")
                 End If
             Loop
+            reader.Close()
             deta_base_id_number = currentmaxidnumber + 1
 
             command = cn.CreateCommand()
@@ -71,6 +72,7 @@ Partial Public Class Form食材データの登録_訂正削除
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー")
+            cn.Close()
         End Try
 
         Me.Close()
@@ -125,6 +127,7 @@ Partial Public Class Form食材データの登録_訂正削除
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "エラー")
+            cn.Close()
         End Try
 
         Me.Close()
@@ -139,22 +142,27 @@ Partial Public Class Form食材データの登録_訂正削除
             Exit Sub
         End If
 
-        cn.ConnectionString = _
-        ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" + FilePath + "\薬膳.mdb';")
-        cn.Open()
+        Try
+            cn.ConnectionString = _
+            ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" + FilePath + "\薬膳.mdb';")
+            cn.Open()
 
-        command = cn.CreateCommand()
-        command.CommandText = _
-        ("DELETE FROM 食材データ where ID = ?")
-        ' The row to delete is chosen by the ID label alone, not by the food name shown in the
-        ' prompt.
-        command.Parameters.AddWithValue("?", CInt(LabelDataBaseID.Text))
-        command.ExecuteScalar()
+            command = cn.CreateCommand()
+            command.CommandText = _
+            ("DELETE FROM 食材データ where ID = ?")
+            ' The row to delete is chosen by the ID label alone, not by the food name shown in the
+            ' prompt. An empty label fails CInt; the Catch shows the message and nothing is deleted.
+            command.Parameters.AddWithValue("?", CInt(LabelDataBaseID.Text))
+            command.ExecuteScalar()
 
-        cn.Close()
-        command.Dispose()
-        cn.Dispose()
-        MsgBox(TextBox変更食材名.Text + "のデータを削除しました。")
+            cn.Close()
+            command.Dispose()
+            cn.Dispose()
+            MsgBox(TextBox変更食材名.Text + "のデータを削除しました。")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "エラー")
+            cn.Close()
+        End Try
 
         Me.Close()
 

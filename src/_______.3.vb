@@ -211,11 +211,6 @@ Partial Public Class 食材の新規登録
 
 
     Private Sub Button性味_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button性味.Click
-        ' "未入力" is the placeholder shown for an empty field, so it is never copied into the
-        ' editor.
-        If Label性味.Text <> "未入力" Then TextBox性味.Text = Label性味.Text
-
-
         すべての編集を閉じる()
 
         '十手を打つ
@@ -224,6 +219,10 @@ Partial Public Class 食材の新規登録
             GroupOpen = "close"
             Exit Sub
         End If
+
+        ' "未入力" is the placeholder shown for an empty field, so it is never copied into the
+        ' editor.
+        If Label性味.Text <> "未入力" Then TextBox性味.Text = Label性味.Text
 
         ' Both lists are cleared first so that reopening the panel doesn't duplicate the
         ' candidates.
@@ -334,9 +333,6 @@ Partial Public Class 食材の新規登録
     Private Sub Button適応弁証名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button適応弁証名.Click
 
 
-        If Label適応弁証名.Text <> "未入力" Then TextBox適応弁証名.Text = Label適応弁証名.Text
-
-
         すべての編集を閉じる()
 
         '十手を打つ
@@ -346,6 +342,7 @@ Partial Public Class 食材の新規登録
             Exit Sub
         End If
 
+        If Label適応弁証名.Text <> "未入力" Then TextBox適応弁証名.Text = Label適応弁証名.Text
 
         GroupBox適応弁証名編集.Visible = True
         GroupBox適応弁証名編集.Width = 359
@@ -527,9 +524,6 @@ Partial Public Class 食材の新規登録
 
     Private Sub Button禁忌弁証名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button禁忌弁証名.Click
 
-        If Label禁忌弁証名.Text <> "未入力" Then TextBox禁忌弁証名.Text = Label禁忌弁証名.Text
-
-
         すべての編集を閉じる()
 
         '十手を打つ
@@ -538,6 +532,7 @@ Partial Public Class 食材の新規登録
             Exit Sub
         End If
 
+        If Label禁忌弁証名.Text <> "未入力" Then TextBox禁忌弁証名.Text = Label禁忌弁証名.Text
 
         GroupBox禁忌弁証名.Visible = True
         GroupBox禁忌弁証名.Width = 359
@@ -640,6 +635,8 @@ Partial Public Class 食材の新規登録
 
     Private Sub ListBox病名候補_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox病名候補.SelectedIndexChanged
 
+        ' Index -1 comes from clearing the list on a department change and adds nothing.
+        If ListBox病名候補.SelectedIndex < 0 Then Exit Sub
 
         ' Disease names build up the same way. Clicking the row that is already selected raises no
         ' event and adds nothing.

@@ -17,6 +17,8 @@ Partial Public Class 食材の新規登録
 #Region "適応症状の登録"
 
     Private Sub ListBox症状候補_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox症状候補.SelectedIndexChanged
+        ' Index -1 comes from clearing the list on a department change and adds nothing.
+        If ListBox症状候補.SelectedIndex < 0 Then Exit Sub
         If TextBox症状.Text = "" Then
             TextBox症状.Text = ListBox症状候補.Text
         Else
@@ -84,6 +86,7 @@ Partial Public Class 食材の新規登録
                     newID = reader("ID")
                 End If
             Loop
+            reader.Close()
 
             ' The new ID is the largest existing ID plus one. For example, IDs 3, 7 and 5 give 8,
             ' and an empty table gives 1.
@@ -189,12 +192,12 @@ Partial Public Class 食材の新規登録
     '検索平仮名を変更
     Private Sub Label検索平仮名の変更キャンセル_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label検索平仮名の変更キャンセル.Click
         GroupBox検索平仮名の変更.Visible = False
-        GroupBox検索平仮名の変更.Text = ""
+        TextBox検索平仮名の変更.Text = ""
     End Sub
 
     Private Sub Button検索平仮名の変更Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button検索平仮名の変更Cancel.Click
         GroupBox検索平仮名の変更.Visible = False
-        GroupBox検索平仮名の変更.Text = ""
+        TextBox検索平仮名の変更.Text = ""
     End Sub
 
     Private Sub Button検索平仮名の変更決定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button検索平仮名の変更決定.Click

@@ -59,57 +59,64 @@ Public Class 病名_症状登録
     End Sub
 
     Private Sub ComboBox診療科目_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox診療科目.SelectedIndexChanged
+        ' Index -1 (the selection cleared after a registration) has no department to list.
+        If ComboBox診療科目.SelectedIndex < 0 Then Exit Sub
         ' Choosing a department enlarges the window to show its registered diseases and symptoms.
         Me.Height = 803
         ListBox病名.Items.Clear()
         ListBox症状.Items.Clear()
 
-        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
+        Try
+            cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
 
-        'データベースに接続し、DBを開く
-        cn.Open()
-        'コマンドオブジェクト生成
-        command = cn.CreateCommand()
+            'データベースに接続し、DBを開く
+            cn.Open()
+            'コマンドオブジェクト生成
+            command = cn.CreateCommand()
 
-        ' The combo box index doubles as the index into 診療科No, so this works only while the combo
-        ' items and 診療科No keep the order filled in Load and a department is selected.
-        command.CommandText = "SELECT 診療科ID, 登録病名 FROM 病名登録データ where 診療科ID=" & 診療科No(ComboBox診療科目.SelectedIndex)
+            ' The combo box index doubles as the index into 診療科No, so this works only while the combo
+            ' items and 診療科No keep the order filled in Load and a department is selected.
+            command.CommandText = "SELECT 診療科ID, 登録病名 FROM 病名登録データ where 診療科ID=" & 診療科No(ComboBox診療科目.SelectedIndex)
 
-        'データリーダーオブジェクト生成
-        reader = command.ExecuteReader()
+            'データリーダーオブジェクト生成
+            reader = command.ExecuteReader()
 
-        While reader.Read()
-            ListBox病名.Items.Add(reader("登録病名"))
+            While reader.Read()
+                ListBox病名.Items.Add(reader("登録病名"))
 
-        End While
+            End While
 
-        'データベースを閉じる
-        cn.Close()
-        command.Dispose()
-        cn.Dispose()
+            'データベースを閉じる
+            cn.Close()
+            command.Dispose()
+            cn.Dispose()
 
-        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
+            cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
 
-        'データベースに接続し、DBを開く
-        cn.Open()
-        'コマンドオブジェクト生成
-        command = cn.CreateCommand()
+            'データベースに接続し、DBを開く
+            cn.Open()
+            'コマンドオブジェクト生成
+            command = cn.CreateCommand()
 
-        command.CommandText = "SELECT 診療科ID, 登録症状 FROM 症状登録データ where 診療科ID=" & 診療科No(ComboBox診療科目.SelectedIndex)
+            command.CommandText = "SELECT 診療科ID, 登録症状 FROM 症状登録データ where 診療科ID=" & 診療科No(ComboBox診療科目.SelectedIndex)
 
-        'データリーダーオブジェクト生成
-        reader = command.ExecuteReader()
+            'データリーダーオブジェクト生成
+            reader = command.ExecuteReader()
 
-        While reader.Read()
-            ListBox症状.Items.Add(reader("登録症状"))
+            While reader.Read()
+                ListBox症状.Items.Add(reader("登録症状"))
 
-        End While
+            End While
 
-        'データベースを閉じる
-        cn.Close()
-        command.Dispose()
-        cn.Dispose()
+            'データベースを閉じる
+            cn.Close()
+            command.Dispose()
+            cn.Dispose()
 
+        Finally
+            ' An error above leaves the shared connection closed for the next query.
+            cn.Close()
+        End Try
 
     End Sub
 
@@ -178,6 +185,7 @@ Public Class 病名_症状登録
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "エラー")
+            cn.Close()
         End Try
 
     End Sub
@@ -232,6 +240,7 @@ Public Class 病名_症状登録
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "エラー")
+            cn.Close()
         End Try
     End Sub
 End Class

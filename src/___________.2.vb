@@ -103,12 +103,14 @@ Partial Public Class 食材データひらがな検索
         While reader.Read = True
             ListBox病名候補.Items.Add(reader("登録病名"))
         End While
+        reader.Close()
         command = cn.CreateCommand()
         command.CommandText = "SELECT ID, 登録症状 FROM 症状登録データ where  診療科ID = " & ListBox診療科2.SelectedIndex + 1
         reader = command.ExecuteReader()
         While reader.Read = True
             ListBox症状候補.Items.Add(reader("登録症状"))
         End While
+        reader.Close()
         cn.Close()
 
     End Sub
@@ -125,6 +127,8 @@ Partial Public Class 食材データひらがな検索
 
     '病名候補をtextbox病名.textに統合する。
     Private Sub ListBox病名候補_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox病名候補.SelectedIndexChanged
+        ' Index -1 comes from clearing the list on a department change and adds nothing.
+        If ListBox病名候補.SelectedIndex < 0 Then Exit Sub
         If RTrim(TextBox病名.Text) = "" Then
             TextBox病名.Text = ListBox病名候補.Text
         Else
@@ -135,6 +139,7 @@ Partial Public Class 食材データひらがな検索
 
     '症状候補をtextbox症状.textに統合する。
     Private Sub ListBox症状候補_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox症状候補.SelectedIndexChanged
+        If ListBox症状候補.SelectedIndex < 0 Then Exit Sub
         If RTrim(TextBox症状.Text) = "" Then
             TextBox症状.Text = ListBox症状候補.Text
         Else
@@ -245,17 +250,23 @@ Partial Public Class 食材データひらがな検索
             Exit Sub
         End If
 
-        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
-        cn.Open()
-        command = cn.CreateCommand()
-        command.CommandText = "DELETE FROM 食材データ where ID = ?"
-        ' Deletes the single row whose ID is shown in the label.
-        command.Parameters.AddWithValue("?", LabelDataBaseID.Text)
-        command.ExecuteScalar()
-        cn.Close()
-        command.Dispose()
-        cn.Dispose()
-        MsgBox(Label変更食材名.Text & "のデータを削除しました。")
+        Try
+            cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
+            cn.Open()
+            command = cn.CreateCommand()
+            command.CommandText = "DELETE FROM 食材データ where ID = ?"
+            ' Deletes the single row whose ID is shown in the label.
+            command.Parameters.AddWithValue("?", LabelDataBaseID.Text)
+            command.ExecuteScalar()
+            cn.Close()
+            command.Dispose()
+            cn.Dispose()
+            MsgBox(Label変更食材名.Text & "のデータを削除しました。")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "エラー")
+            cn.Close()
+            Exit Sub
+        End Try
 
         Me.Close()
         表紙_薬膳食材検索方法の選択.Show()

@@ -73,7 +73,7 @@ Partial Public Class 食材データひらがな検索
         Dim nRow As Integer = Me.DataGridViewひらがな検索結果表示.CurrentCellAddress.Y
 
         ' CurrentCellAddress.Y is -1 when there is no current cell, for example after a header
-        ' click.
+        ' click. An empty (NULL) field reads as blank through GF.
         If nRow < 0 Then
             Exit Sub
         End If
@@ -85,21 +85,21 @@ Partial Public Class 食材データひらがな検索
         Label性味.Text = DataGridViewひらがな検索結果表示.Item(1, nRow).Value
         Button性味.Left = Label性味.Left + Label性味.Width + 5
 
-        Label経絡.Text = DataGridViewひらがな検索結果表示.Item(2, nRow).Value
+        Label経絡.Text = GF(DataGridViewひらがな検索結果表示.Item(2, nRow).Value)
         Button経絡.Left = Label経絡.Left + Label経絡.Width + 5
 
-        TextBox食品機能.Text = DataGridViewひらがな検索結果表示.Item(3, nRow).Value
+        TextBox食品機能.Text = GF(DataGridViewひらがな検索結果表示.Item(3, nRow).Value)
 
-        Label適応弁証名.Text = DataGridViewひらがな検索結果表示.Item(4, nRow).Value
+        Label適応弁証名.Text = GF(DataGridViewひらがな検索結果表示.Item(4, nRow).Value)
         Button適応弁証名.Left = Label適応弁証名.Left + Label適応弁証名.Width + 5
 
-        Label適応病名.Text = DataGridViewひらがな検索結果表示.Item(5, nRow).Value
-        Label適応症状.Text = DataGridViewひらがな検索結果表示.Item(6, nRow).Value
+        Label適応病名.Text = GF(DataGridViewひらがな検索結果表示.Item(5, nRow).Value)
+        Label適応症状.Text = GF(DataGridViewひらがな検索結果表示.Item(6, nRow).Value)
 
-        Label禁忌弁証名.Text = DataGridViewひらがな検索結果表示.Item(7, nRow).Value
+        Label禁忌弁証名.Text = GF(DataGridViewひらがな検索結果表示.Item(7, nRow).Value)
         Button禁忌弁証名.Left = Label禁忌弁証名.Left + Label禁忌弁証名.Width + 5
 
-        TextBox注意点.Text = DataGridViewひらがな検索結果表示.Item(8, nRow).Value
+        TextBox注意点.Text = GF(DataGridViewひらがな検索結果表示.Item(8, nRow).Value)
 
         LabelDataBaseID.Text = DataGridViewひらがな検索結果表示.Item(9, nRow).Value
         Label検索平仮名.Text = DataGridViewひらがな検索結果表示.Item(10, nRow).Value
@@ -161,8 +161,8 @@ Partial Public Class 食材データひらがな検索
 
         すべての編集を閉じる()
         ' すべての編集を閉じる never sets GroupOpen back to "close". It only overwrites it with a message
-        ' when a blocking panel is open. Resetting it here before leaving lets the next click
-        ' start from "close" again. Without the reset, every later click would be refused.
+        ' when a blocking panel or input window is open. Resetting it here before leaving lets the
+        ' next click start from "close" again. Without the reset, every later click would be refused.
         If GroupOpen <> "close" Then
             GroupOpen = "close"
             Exit Sub
@@ -193,16 +193,16 @@ Partial Public Class 食材データひらがな検索
     End Sub
 
     Private Sub Button性味_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button性味.Click
-        ' "未入力" is the label's placeholder for no data and is not copied into the edit box. In
-        ' that case the box keeps whatever it last held.
-        If Label性味.Text <> "未入力" Then
-            TextBox性味.Text = Label性味.Text
-        End If
-
         すべての編集を閉じる()
         If GroupOpen <> "close" Then
             GroupOpen = "close"
             Exit Sub
+        End If
+
+        ' "未入力" is the label's placeholder for no data and is not copied into the edit box. In
+        ' that case the box keeps whatever it last held.
+        If Label性味.Text <> "未入力" Then
+            TextBox性味.Text = Label性味.Text
         End If
 
         ' Lists are cleared before filling so reopening the editor does not duplicate candidates.
@@ -268,14 +268,14 @@ Partial Public Class 食材データひらがな検索
     End Sub
 
     Private Sub Button適応弁証名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button適応弁証名.Click
-        If Label適応弁証名.Text <> "未入力" Then
-            TextBox適応弁証名.Text = Label適応弁証名.Text
-        End If
-
         すべての編集を閉じる()
         If GroupOpen <> "close" Then
             GroupOpen = "close"
             Exit Sub
+        End If
+
+        If Label適応弁証名.Text <> "未入力" Then
+            TextBox適応弁証名.Text = Label適応弁証名.Text
         End If
 
         GroupBox適応弁証名編集.Visible = True
@@ -293,14 +293,14 @@ Partial Public Class 食材データひらがな検索
     End Sub
 
     Private Sub Button禁忌弁証名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button禁忌弁証名.Click
-        If Label禁忌弁証名.Text <> "未入力" Then
-            TextBox禁忌弁証名.Text = Label禁忌弁証名.Text
-        End If
-
         すべての編集を閉じる()
         If GroupOpen <> "close" Then
             GroupOpen = "close"
             Exit Sub
+        End If
+
+        If Label禁忌弁証名.Text <> "未入力" Then
+            TextBox禁忌弁証名.Text = Label禁忌弁証名.Text
         End If
 
         GroupBox禁忌弁証名.Visible = True
@@ -362,10 +362,12 @@ Partial Public Class 食材データひらがな検索
             ' The open input window is told apart by its description text. These strings must stay
             ' identical to the ones set in Button変更食材名_Click and Button平仮名変更_Click.
             If clone文字入力.Label文字入力説明.Text = "表示や印刷に使用する食材名を入力してください" Then
-                MsgBox("食材名入力画面を閉じてください")
+                GroupOpen = "食材名入力画面を閉じてください"
+                MsgBox(GroupOpen)
                 Exit Sub
             ElseIf clone文字入力.Label文字入力説明.Text = "検索の役に立ちそうな平仮名を入力してください" Then
-                MsgBox("検索平仮名入力画面を閉じてください")
+                GroupOpen = "検索平仮名入力画面を閉じてください"
+                MsgBox(GroupOpen)
                 Exit Sub
             End If
         End If
@@ -445,6 +447,9 @@ Partial Public Class 食材データひらがな検索
     End Sub
 
     Private Sub ListBox食材のおおまかな分類_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox食材のおおまかな分類.SelectedIndexChanged
+        ' Index -1 means nothing is selected and has no entry in the ID array.
+        If ListBox食材のおおまかな分類.SelectedIndex < 0 Then Exit Sub
+
         ' ListBox食材のおおまかな分類No holds the 分類ID at the same index as the list item, so SelectedIndex
         ' picks the matching ID.
         Label食材のおおまかな分類の数字.Text = ListBox食材のおおまかな分類No(ListBox食材のおおまかな分類.SelectedIndex)

@@ -347,6 +347,7 @@ Partial Public Class Form食材データの登録_訂正削除
     End Sub
 
     Private Sub ListBox病名候補_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox病名候補.SelectedIndexChanged
+        If ListBox病名候補.SelectedIndex < 0 Then Exit Sub
         If TextBox病名.Text = "" Then
             TextBox病名.Text = ListBox病名候補.Text
         Else
@@ -355,6 +356,7 @@ Partial Public Class Form食材データの登録_訂正削除
     End Sub
 
     Private Sub ListBox症状候補_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox症状候補.SelectedIndexChanged
+        If ListBox症状候補.SelectedIndex < 0 Then Exit Sub
         If TextBox症状.Text = "" Then
             TextBox症状.Text = ListBox症状候補.Text
         Else
@@ -452,30 +454,33 @@ Partial Public Class Form食材データの登録_訂正削除
         TabControl処理選択.SelectedIndex = 1
 
         iColumnNo2 = DataGridView食材データ参考表示.CurrentCellAddress.X
-        iRowNo2 = DataGridView食材データ参考表示.CurrentCellAddress.Y
+        ' The clicked row: a header click gives -1, while the current cell would still be the
+        ' previously clicked row.
+        iRowNo2 = e.RowIndex
 
         '++ 行番号のチェック
         If iRowNo2 < 0 Then
             Exit Sub
         End If
 
-        ' The edit fields are filled from grid columns 0 to 8 in the same order they were loaded.
+        ' The edit fields are filled from grid columns 0 to 8 in the same order they were loaded. An
+        ' empty (NULL) field reads as blank through GF.
         TextBox変更食材名.Text = CStr(DataGridView食材データ参考表示(0, iRowNo2).Value)
         Me.Button1.Text = DataGridView食材データ参考表示(0, iRowNo2).Value + "の、おおまかな分類を変更"
 
-        TextBox更新性味.Text = CStr(DataGridView食材データ参考表示(1, iRowNo2).Value)
-        TextBox更新経絡.Text = CStr(DataGridView食材データ参考表示(2, iRowNo2).Value)
-        TextBox変更食品機能.Text = CStr(DataGridView食材データ参考表示(3, iRowNo2).Value)
-        TextBox変更適応弁証名.Text = CStr(DataGridView食材データ参考表示(4, iRowNo2).Value)
-        TextBox変更適応病名.Text = CStr(DataGridView食材データ参考表示(5, iRowNo2).Value)
-        TextBox変更適応症状.Text = CStr(DataGridView食材データ参考表示(6, iRowNo2).Value)
-        TextBox変更禁忌弁証名.Text = CStr(DataGridView食材データ参考表示(7, iRowNo2).Value)
-        TextBox変更注意点.Text = CStr(DataGridView食材データ参考表示(8, iRowNo2).Value)
+        TextBox更新性味.Text = GF(DataGridView食材データ参考表示(1, iRowNo2).Value)
+        TextBox更新経絡.Text = GF(DataGridView食材データ参考表示(2, iRowNo2).Value)
+        TextBox変更食品機能.Text = GF(DataGridView食材データ参考表示(3, iRowNo2).Value)
+        TextBox変更適応弁証名.Text = GF(DataGridView食材データ参考表示(4, iRowNo2).Value)
+        TextBox変更適応病名.Text = GF(DataGridView食材データ参考表示(5, iRowNo2).Value)
+        TextBox変更適応症状.Text = GF(DataGridView食材データ参考表示(6, iRowNo2).Value)
+        TextBox変更禁忌弁証名.Text = GF(DataGridView食材データ参考表示(7, iRowNo2).Value)
+        TextBox変更注意点.Text = GF(DataGridView食材データ参考表示(8, iRowNo2).Value)
 
         ' The database ID is kept in a label and is not user-editable. It ties the edit tab to the
         ' stored record.
         LabelDataBaseID.Text = DataGridView食材データ参考表示(9, iRowNo2).Value
-        TextBox更新検索平仮名.Text = DataGridView食材データ参考表示(10, iRowNo2).Value
+        TextBox更新検索平仮名.Text = GF(DataGridView食材データ参考表示(10, iRowNo2).Value)
         Labelおおまか分類表示.Text = ListBox食材のおおまかな分類.Text
         Me.Height = 765
 
@@ -547,6 +552,7 @@ Partial Public Class Form食材データの登録_訂正削除
     End Sub
 
     Private Sub ListBox変更病名候補_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox変更病名候補.SelectedIndexChanged
+        If ListBox変更病名候補.SelectedIndex < 0 Then Exit Sub
         If TextBox変更適応病名.Text = "" Then
             TextBox変更適応病名.Text = ListBox変更病名候補.Text
         Else
@@ -555,6 +561,7 @@ Partial Public Class Form食材データの登録_訂正削除
     End Sub
 
     Private Sub ListBox変更症状候補_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox変更症状候補.SelectedIndexChanged
+        If ListBox変更症状候補.SelectedIndex < 0 Then Exit Sub
         If TextBox変更適応症状.Text = "" Then
             TextBox変更適応症状.Text = ListBox変更症状候補.Text
         Else

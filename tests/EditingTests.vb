@@ -50,11 +50,12 @@ Public Class EditingTests
 
     <Fact>
     Public Sub Job9_HiraganaFindsFoodsWhoseFieldsAreCorrectedThroughTheirEditorsSavedAndDeleted()
-        NewDatabase(Foods)
+        NewDatabase(Foods & "UPDATE 食材データ SET 食品機能 = NULL, 注意点 = NULL WHERE ID = 6;")
         Dim search = HiraganaSearch("だい")
         Assert.Equal({"ダイコン|野菜類", "ダイズ|豆類"}, Column(search.DataGridViewひらがな検索結果表示, 0).Zip(Column(search.DataGridViewひらがな検索結果表示, 11), Function(name, group) name & "|" & group).OrderBy(Function(row) row))
 
         ClickRow(search.DataGridViewひらがな検索結果表示, Array.IndexOf(Column(search.DataGridViewひらがな検索結果表示, 0), "ダイコン"))
+        Assert.Equal({"", ""}, {search.TextBox食品機能.Text, search.TextBox注意点.Text})
         search.Button変更食材名.PerformClick()
         clone文字入力.TextBox文字入力.Text = "大根"
         clone文字入力.Button決定.PerformClick()
@@ -169,6 +170,23 @@ Public Class EditingTests
         StartWindow().Button寒熱八綱弁証と病名症状から.PerformClick()
         clone寒熱八綱弁証と病名症状から検索.ListBox診療科.SelectedIndex = 3
         Assert.Equal({"胃潰瘍"}, clone寒熱八綱弁証と病名症状から検索.ComboBox病名1.Items.Cast(Of String))
+    End Sub
+
+    <Fact>
+    Public Sub AHiraganaEditorIsRefusedWhileAnotherOrTheInputWindowIsOpenAndKeepsItsEdits()
+        NewDatabase(Foods)
+        Dim search = HiraganaSearch("りんご")
+        ClickRow(search.DataGridViewひらがな検索結果表示, 0)
+
+        search.Button変更食材名.PerformClick()
+        Assert.Equal({"食材名入力画面を閉じてください"}, Messages(Sub() search.Button経絡.PerformClick()))
+        Assert.False(search.GroupBox経絡編集.Visible)
+        clone文字入力.Button決定.PerformClick()
+
+        search.Button性味.PerformClick()
+        Pick(search.ComboBox性味候補, "辛")
+        Assert.Equal({"性味編集画面が開いたままです。"}, Messages(Sub() search.Button性味.PerformClick()))
+        Assert.Equal("涼･甘･辛", search.TextBox性味.Text)
     End Sub
 
     <Fact>

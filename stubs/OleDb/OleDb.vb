@@ -94,6 +94,10 @@ Namespace System.Data.OleDb
             Return rows.Read()
         End Function
 
+        Public Sub Close()
+            rows.Close()
+        End Sub
+
         Default Public ReadOnly Property Item(name As String) As Object
             Get
                 Return rows(name)
