@@ -93,25 +93,29 @@ Partial Public Class 食材データひらがな検索
         ' The Jet 4.0 provider is 32-bit only, so this needs a 32-bit process and 薬膳.mdb inside
         ' FilePath.
         cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
-        cn.Open()
-        command = cn.CreateCommand()
-        ' The department ID is the list position plus one, so the list order must match IDs
-        ' starting at 1. For example, the third row queries ID 3. With nothing selected,
-        ' SelectedIndex is -1 and the query asks for ID 0.
-        command.CommandText = "SELECT ID, 登録病名 FROM 病名登録データ where  診療科ID = " & ListBox診療科1.SelectedIndex + 1
-        reader = command.ExecuteReader()
-        While reader.Read = True
-            ListBox病名候補.Items.Add(reader("登録病名"))
-        End While
-        reader.Close()
-        command = cn.CreateCommand()
-        command.CommandText = "SELECT ID, 登録症状 FROM 症状登録データ where  診療科ID = " & ListBox診療科2.SelectedIndex + 1
-        reader = command.ExecuteReader()
-        While reader.Read = True
-            ListBox症状候補.Items.Add(reader("登録症状"))
-        End While
-        reader.Close()
-        cn.Close()
+        Try
+            cn.Open()
+            command = cn.CreateCommand()
+            ' The department ID is the list position plus one, so the list order must match IDs
+            ' starting at 1. For example, the third row queries ID 3. With nothing selected,
+            ' SelectedIndex is -1 and the query asks for ID 0.
+            command.CommandText = "SELECT ID, 登録病名 FROM 病名登録データ where  診療科ID = " & ListBox診療科1.SelectedIndex + 1
+            reader = command.ExecuteReader()
+            While reader.Read = True
+                ListBox病名候補.Items.Add(reader("登録病名"))
+            End While
+            reader.Close()
+            command = cn.CreateCommand()
+            command.CommandText = "SELECT ID, 登録症状 FROM 症状登録データ where  診療科ID = " & ListBox診療科2.SelectedIndex + 1
+            reader = command.ExecuteReader()
+            While reader.Read = True
+                ListBox症状候補.Items.Add(reader("登録症状"))
+            End While
+            reader.Close()
+        Finally
+            ' An error above leaves the shared connection closed for the next query.
+            cn.Close()
+        End Try
 
     End Sub
 
