@@ -15,7 +15,7 @@ Public Class Form食材指導箋
         Me.Refresh()
         Me.PrintForm(Me)
         Me.Close()
-        Module薬膳食材検索.g食材指導箋弁証弁証と病名症状から = Nothing
+        Module薬膳食材検索.g食材指導箋弁証と病名症状から = Nothing
 
     End Sub
 

@@ -838,11 +838,11 @@ Check寒熱禁忌Next食品:
             End If
         End If
 
-        g食材指導箋弁証弁証と病名症状から = New Form食材指導箋
-        g食材指導箋弁証弁証と病名症状から.Show()
+        g食材指導箋弁証と病名症状から = New Form食材指導箋
+        g食材指導箋弁証と病名症状から.Show()
 
-        g食材指導箋弁証弁証と病名症状から.Label弁証名.Text = W弁証名1 & W弁証名2 & "」"
-        g食材指導箋弁証弁証と病名症状から.GroupBox2.Width = g食材指導箋弁証弁証と病名症状から.Label弁証名.Width + 35
+        g食材指導箋弁証と病名症状から.Label弁証名.Text = W弁証名1 & W弁証名2 & "」"
+        g食材指導箋弁証と病名症状から.GroupBox2.Width = g食材指導箋弁証と病名症状から.Label弁証名.Width + 35
 
         W病名症状 = ""
         If ComboBox病名1.Text.ToString <> "" Then
@@ -879,57 +879,57 @@ Check寒熱禁忌Next食品:
         End If
 
 
-        g食材指導箋弁証弁証と病名症状から.Label病名症状.Text = W病名症状
-        g食材指導箋弁証弁証と病名症状から.Label3.Visible = True
-        g食材指導箋弁証弁証と病名症状から.Label病名症状.Visible = True
-        g食材指導箋弁証弁証と病名症状から.不要GroupBox体質にやさしい食材.Visible = False
-        g食材指導箋弁証弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Visible = True
-        g食材指導箋弁証弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Top = 170
-        g食材指導箋弁証弁証と病名症状から.GroupBox3.Visible = True
-        g食材指導箋弁証弁証と病名症状から.GroupBox3.Width = g食材指導箋弁証弁証と病名症状から.Label病名症状.Width
+        g食材指導箋弁証と病名症状から.Label病名症状.Text = W病名症状
+        g食材指導箋弁証と病名症状から.Label3.Visible = True
+        g食材指導箋弁証と病名症状から.Label病名症状.Visible = True
+        g食材指導箋弁証と病名症状から.不要GroupBox体質にやさしい食材.Visible = False
+        g食材指導箋弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Visible = True
+        g食材指導箋弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Top = 170
+        g食材指導箋弁証と病名症状から.GroupBox3.Visible = True
+        g食材指導箋弁証と病名症状から.GroupBox3.Width = g食材指導箋弁証と病名症状から.Label病名症状.Width
         '-----------
         J = 0
 
-        g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text = ""
+        g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text = ""
         ' This stops one row short of the grid's last row. Names are joined with ",  " and wrapped
         ' at about 45 characters. J counts each name's length plus 1, not the 3 characters
         ' actually appended. For example, with J = 40 a 6-character name gives 46 > 45, so a blank
         ' line is started and J becomes 7.
         For I = 0 To DataGridView病名症状検索結果.RowCount - 2
             If J + Len(DataGridView病名症状検索結果.Item(0, I).Value) > 45 Then
-                g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text = g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text + vbCr + vbLf + vbCr + vbLf + DataGridView病名症状検索結果.Item(0, I).Value + ",  "
+                g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text = g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text + vbCr + vbLf + vbCr + vbLf + DataGridView病名症状検索結果.Item(0, I).Value + ",  "
                 J = Len(DataGridView病名症状検索結果.Item(0, I).Value) + 1
             Else
-                g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text = g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text + DataGridView病名症状検索結果.Item(0, I).Value + ",  "
+                g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text = g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Text + DataGridView病名症状検索結果.Item(0, I).Value + ",  "
                 J = J + Len(DataGridView病名症状検索結果.Item(0, I).Value) + 1
             End If
         Next
 
         ' This centres the label inside its group box, then shifts it 20 pixels left.
-        g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Left = (g食材指導箋弁証弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Width - g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Width) / 2 - 20
-        g食材指導箋弁証弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Height = g食材指導箋弁証弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Height + 45
+        g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Left = (g食材指導箋弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Width - g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Width) / 2 - 20
+        g食材指導箋弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Height = g食材指導箋弁証と病名症状から.Label病気症状から見て体質にやさしい食品.Height + 45
         ' The reduce-list box is stacked 25 pixels below the suitable-food box, whose height was
         ' just fitted to its label.
-        g食材指導箋弁証弁証と病名症状から.GroupBox量を控えたい食材.Top = g食材指導箋弁証弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Top + g食材指導箋弁証弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Height + 25
+        g食材指導箋弁証と病名症状から.GroupBox量を控えたい食材.Top = g食材指導箋弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Top + g食材指導箋弁証と病名症状から.GroupBox病気症状から見て体質にやさしい食品.Height + 25
         '--------
         I = 0
-        g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Text = ""
+        g食材指導箋弁証と病名症状から.Label量を控えたい食材.Text = ""
 
         J = 0
         ' This is the same wrapping rule as the suitable-food list, applied to the reduce-list
         ' grid.
         For I = 0 To DataGridView八綱弁証禁忌検索結果.RowCount - 2
             If J + Len(DataGridView八綱弁証禁忌検索結果.Item(0, I).Value) > 45 Then
-                g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Text = g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Text + vbCr + vbLf + vbCr + vbLf + DataGridView八綱弁証禁忌検索結果.Item(0, I).Value + ",  "
+                g食材指導箋弁証と病名症状から.Label量を控えたい食材.Text = g食材指導箋弁証と病名症状から.Label量を控えたい食材.Text + vbCr + vbLf + vbCr + vbLf + DataGridView八綱弁証禁忌検索結果.Item(0, I).Value + ",  "
                 J = Len(DataGridView八綱弁証禁忌検索結果.Item(0, I).Value) + 1
             Else
-                g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Text = g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Text + DataGridView八綱弁証禁忌検索結果.Item(0, I).Value + ",  "
+                g食材指導箋弁証と病名症状から.Label量を控えたい食材.Text = g食材指導箋弁証と病名症状から.Label量を控えたい食材.Text + DataGridView八綱弁証禁忌検索結果.Item(0, I).Value + ",  "
                 J = J + Len(DataGridView八綱弁証禁忌検索結果.Item(0, I).Value) + 1
             End If
         Next
 
-        g食材指導箋弁証弁証と病名症状から.GroupBox量を控えたい食材.Height = g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Height + 35
-        g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Left = (g食材指導箋弁証弁証と病名症状から.GroupBox量を控えたい食材.Width - g食材指導箋弁証弁証と病名症状から.Label量を控えたい食材.Width) / 2
+        g食材指導箋弁証と病名症状から.GroupBox量を控えたい食材.Height = g食材指導箋弁証と病名症状から.Label量を控えたい食材.Height + 35
+        g食材指導箋弁証と病名症状から.Label量を控えたい食材.Left = (g食材指導箋弁証と病名症状から.GroupBox量を控えたい食材.Width - g食材指導箋弁証と病名症状から.Label量を控えたい食材.Width) / 2
     End Sub
 
 End Class

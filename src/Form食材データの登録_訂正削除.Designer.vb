@@ -82,7 +82,7 @@ Partial Class Form食材データの登録_訂正削除
         Me.Label28 = New System.Windows.Forms.Label()
         Me.LabelDataBaseID = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
-        Me.LabelLabel変更食材のおおまかな分類の数字 = New System.Windows.Forms.Label()
+        Me.Label変更食材のおおまかな分類の数字 = New System.Windows.Forms.Label()
         Me.TextBox更新経絡 = New System.Windows.Forms.TextBox()
         Me.TextBox更新性味 = New System.Windows.Forms.TextBox()
         Me.TextBox変更禁忌弁証名 = New System.Windows.Forms.TextBox()
@@ -937,7 +937,7 @@ Partial Class Form食材データの登録_訂正削除
         Me.Panel2.Controls.Add(Me.Label28)
         Me.Panel2.Controls.Add(Me.LabelDataBaseID)
         Me.Panel2.Controls.Add(Me.Label19)
-        Me.Panel2.Controls.Add(Me.LabelLabel変更食材のおおまかな分類の数字)
+        Me.Panel2.Controls.Add(Me.Label変更食材のおおまかな分類の数字)
         Me.Panel2.Controls.Add(Me.TextBox更新経絡)
         Me.Panel2.Controls.Add(Me.TextBox更新性味)
         Me.Panel2.Controls.Add(Me.TextBox変更禁忌弁証名)
@@ -1042,16 +1042,16 @@ Partial Class Form食材データの登録_訂正削除
         Me.Label19.TabIndex = 64
         Me.Label19.Text = "DataBaseID"
         '
-        'LabelLabel変更食材のおおまかな分類の数字
+        'Label変更食材のおおまかな分類の数字
         '
-        Me.LabelLabel変更食材のおおまかな分類の数字.AutoSize = True
-        Me.LabelLabel変更食材のおおまかな分類の数字.Font = New System.Drawing.Font("ＭＳ 明朝", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.LabelLabel変更食材のおおまかな分類の数字.Location = New System.Drawing.Point(179, 12)
-        Me.LabelLabel変更食材のおおまかな分類の数字.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.LabelLabel変更食材のおおまかな分類の数字.Name = "LabelLabel変更食材のおおまかな分類の数字"
-        Me.LabelLabel変更食材のおおまかな分類の数字.Size = New System.Drawing.Size(224, 14)
-        Me.LabelLabel変更食材のおおまかな分類の数字.TabIndex = 66
-        Me.LabelLabel変更食材のおおまかな分類の数字.Text = "Label食材のおおまかな分類の数字"
+        Me.Label変更食材のおおまかな分類の数字.AutoSize = True
+        Me.Label変更食材のおおまかな分類の数字.Font = New System.Drawing.Font("ＭＳ 明朝", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label変更食材のおおまかな分類の数字.Location = New System.Drawing.Point(179, 12)
+        Me.Label変更食材のおおまかな分類の数字.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label変更食材のおおまかな分類の数字.Name = "Label変更食材のおおまかな分類の数字"
+        Me.Label変更食材のおおまかな分類の数字.Size = New System.Drawing.Size(224, 14)
+        Me.Label変更食材のおおまかな分類の数字.TabIndex = 66
+        Me.Label変更食材のおおまかな分類の数字.Text = "Label食材のおおまかな分類の数字"
         '
         'TextBox更新経絡
         '

@@ -37,7 +37,7 @@ Partial Public Class Form食材データの登録_訂正削除
 
 
     Private Sub Form食材データの登録_訂正削除_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        a = Nothing
+        clone食材データの登録_訂正削除 = Nothing
     End Sub
 
     Private Sub 食材データの登録_訂正削除_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -253,7 +253,7 @@ Partial Public Class Form食材データの登録_訂正削除
         ' The category ID, not its name, is shown here and on the edit tab.
         Label食材のおおまかな分類の数字.Text = ListBox食材のおおまかな分類No(ListBox食材のおおまかな分類.SelectedIndex)
 
-        Me.LabelLabel変更食材のおおまかな分類の数字.Text = ListBox食材のおおまかな分類No(ListBox食材のおおまかな分類.SelectedIndex)
+        Me.Label変更食材のおおまかな分類の数字.Text = ListBox食材のおおまかな分類No(ListBox食材のおおまかな分類.SelectedIndex)
 
         cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\薬膳.mdb';"
         cn.Open()
@@ -437,7 +437,7 @@ Partial Public Class Form食材データの登録_訂正削除
     Private Sub DataGridView食材データ参考表示_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView食材データ参考表示.CellClick
         Dim rtn As Integer
 
-        Dim iRowNo2 As Integer
+        Dim iRowNo As Integer
         Dim iColumnNo2 As Integer
         ' Height 269 is the collapsed layout set in Load. Any other height on tab 1 means an edit
         ' form is already open, so the user is asked before it is overwritten.
@@ -456,35 +456,35 @@ Partial Public Class Form食材データの登録_訂正削除
         iColumnNo2 = DataGridView食材データ参考表示.CurrentCellAddress.X
         ' The clicked row: a header click gives -1, while the current cell would still be the
         ' previously clicked row.
-        iRowNo2 = e.RowIndex
+        iRowNo = e.RowIndex
 
         '++ 行番号のチェック
-        If iRowNo2 < 0 Then
+        If iRowNo < 0 Then
             Exit Sub
         End If
 
         ' The edit fields are filled from grid columns 0 to 8 in the same order they were loaded. An
         ' empty (NULL) field reads as blank through GF.
-        TextBox変更食材名.Text = CStr(DataGridView食材データ参考表示(0, iRowNo2).Value)
-        Me.Button1.Text = DataGridView食材データ参考表示(0, iRowNo2).Value + "の、おおまかな分類を変更"
+        TextBox変更食材名.Text = CStr(DataGridView食材データ参考表示(0, iRowNo).Value)
+        Me.Button1.Text = DataGridView食材データ参考表示(0, iRowNo).Value + "の、おおまかな分類を変更"
 
-        TextBox更新性味.Text = GF(DataGridView食材データ参考表示(1, iRowNo2).Value)
-        TextBox更新経絡.Text = GF(DataGridView食材データ参考表示(2, iRowNo2).Value)
-        TextBox変更食品機能.Text = GF(DataGridView食材データ参考表示(3, iRowNo2).Value)
-        TextBox変更適応弁証名.Text = GF(DataGridView食材データ参考表示(4, iRowNo2).Value)
-        TextBox変更適応病名.Text = GF(DataGridView食材データ参考表示(5, iRowNo2).Value)
-        TextBox変更適応症状.Text = GF(DataGridView食材データ参考表示(6, iRowNo2).Value)
-        TextBox変更禁忌弁証名.Text = GF(DataGridView食材データ参考表示(7, iRowNo2).Value)
-        TextBox変更注意点.Text = GF(DataGridView食材データ参考表示(8, iRowNo2).Value)
+        TextBox更新性味.Text = GF(DataGridView食材データ参考表示(1, iRowNo).Value)
+        TextBox更新経絡.Text = GF(DataGridView食材データ参考表示(2, iRowNo).Value)
+        TextBox変更食品機能.Text = GF(DataGridView食材データ参考表示(3, iRowNo).Value)
+        TextBox変更適応弁証名.Text = GF(DataGridView食材データ参考表示(4, iRowNo).Value)
+        TextBox変更適応病名.Text = GF(DataGridView食材データ参考表示(5, iRowNo).Value)
+        TextBox変更適応症状.Text = GF(DataGridView食材データ参考表示(6, iRowNo).Value)
+        TextBox変更禁忌弁証名.Text = GF(DataGridView食材データ参考表示(7, iRowNo).Value)
+        TextBox変更注意点.Text = GF(DataGridView食材データ参考表示(8, iRowNo).Value)
 
         ' The database ID is kept in a label and is not user-editable. It ties the edit tab to the
         ' stored record.
-        LabelDataBaseID.Text = DataGridView食材データ参考表示(9, iRowNo2).Value
-        TextBox更新検索平仮名.Text = GF(DataGridView食材データ参考表示(10, iRowNo2).Value)
+        LabelDataBaseID.Text = DataGridView食材データ参考表示(9, iRowNo).Value
+        TextBox更新検索平仮名.Text = GF(DataGridView食材データ参考表示(10, iRowNo).Value)
         Labelおおまか分類表示.Text = ListBox食材のおおまかな分類.Text
         Me.Height = 765
 
-        MsgBox("タブ表示を [ " + DataGridView食材データ参考表示(0, iRowNo2).Value + " ] の変更削除に切り替えました")
+        MsgBox("タブ表示を [ " + DataGridView食材データ参考表示(0, iRowNo).Value + " ] の変更削除に切り替えました")
         ' The category list stays hidden after a food is chosen for editing. Nothing shown here
         ' makes it visible again.
         Me.ListBox食材のおおまかな分類.Visible = False

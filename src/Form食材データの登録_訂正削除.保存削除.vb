@@ -103,7 +103,7 @@ Partial Public Class Form食材データの登録_訂正削除
             ' placeholders.
             command.CommandText = _
             ("UPDATE 食材データ set 食材の大まかな分類 = ?, 食品名 = ?, 検索 = ?, 性味 = ?, 経絡 = ?, 食品機能 = ?, 適応弁証名 = ?, 適応症状 = ?, 適応病名 = ?, 禁忌弁証名 = ?, 注意点 = ? where ID = ?")
-            command.Parameters.AddWithValue("?", CInt(LabelLabel変更食材のおおまかな分類の数字.Text))
+            command.Parameters.AddWithValue("?", CInt(Label変更食材のおおまかな分類の数字.Text))
             command.Parameters.AddWithValue("?", TextBox変更食材名.Text)
             command.Parameters.AddWithValue("?", TextBox更新検索平仮名.Text)
             command.Parameters.AddWithValue("?", TextBox更新性味.Text)
@@ -135,10 +135,10 @@ Partial Public Class Form食材データの登録_訂正削除
     End Sub
 
     Private Sub Buttonデータ削除_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonデータ削除.Click
-        Dim vbYesNoCancel As Integer
+        Dim result As Integer
         ' Only Cancel stops the delete; closing the dialog also returns Cancel.
-        vbYesNoCancel = MsgBox(TextBox変更食材名.Text + "のデータを削除してもいいですか？", MsgBoxStyle.OkCancel, "確認")
-        If vbYesNoCancel = MsgBoxResult.Cancel Then
+        result = MsgBox(TextBox変更食材名.Text + "のデータを削除してもいいですか？", MsgBoxStyle.OkCancel, "確認")
+        If result = MsgBoxResult.Cancel Then
             Exit Sub
         End If
 
@@ -176,7 +176,7 @@ Partial Public Class Form食材データの登録_訂正削除
     End Sub
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
-        a.Close()
+        clone食材データの登録_訂正削除.Close()
 
     End Sub
 

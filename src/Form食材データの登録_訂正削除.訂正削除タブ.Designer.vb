@@ -49,7 +49,7 @@ Partial Class Form食材データの登録_訂正削除
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents LabelDataBaseID As System.Windows.Forms.Label
     Friend WithEvents Label食材のおおまかな分類の数字 As System.Windows.Forms.Label
-    Friend WithEvents LabelLabel変更食材のおおまかな分類の数字 As System.Windows.Forms.Label
+    Friend WithEvents Label変更食材のおおまかな分類の数字 As System.Windows.Forms.Label
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Label25 As System.Windows.Forms.Label

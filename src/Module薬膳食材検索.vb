@@ -22,11 +22,11 @@ Module Module薬膳食材検索
     Public 診療科No(30) As Integer
     Public ListBox食材のおおまかな分類No(50)
 
-    Public a As Form食材データの登録_訂正削除
-    Public b As 病名_症状登録
+    Public clone食材データの登録_訂正削除 As Form食材データの登録_訂正削除
+    Public clone病名_症状登録 As 病名_症状登録
     Public g食材指導箋 As Form食材指導箋
     Public g食材指導箋弁証のみ As Form食材指導箋弁証のみ
-    Public g食材指導箋弁証弁証と病名症状から As Form食材指導箋
+    Public g食材指導箋弁証と病名症状から As Form食材指導箋
     Public clone寒熱八綱弁証から検索 As Form寒熱八綱弁証から検索
     Public clone寒熱八綱弁証と病名症状から検索 As Form寒熱八綱弁証と病名症状から検索
     Public clone食材データひらがな検索 As 食材データひらがな検索

@@ -15,7 +15,7 @@ Public Class 病名_症状登録
 
         Else
         End If
-        b = Nothing
+        clone病名_症状登録 = Nothing
 
     End Sub
 

@@ -89,8 +89,8 @@ Public Class 表紙_薬膳食材検索方法の選択
     End Sub
 
     Private Sub 病名症状検索用語登録ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 病名症状検索用語登録ToolStripMenuItem.Click
-        b = New 病名_症状登録
-        b.Show()
+        clone病名_症状登録 = New 病名_症状登録
+        clone病名_症状登録.Show()
     End Sub
 
     Private Sub バージョン情報AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報AToolStripMenuItem.Click

@@ -147,23 +147,23 @@ Public Class EditingTests
     Public Sub Job11_DiseaseAndSymptomAreStoredUnderTheChosenDepartmentAndOfferedToTheSearch()
         NewDatabase()
         StartWindow().病名症状検索用語登録ToolStripMenuItem.PerformClick()
-        b.ComboBox診療科目.SelectedIndex = 3
-        b.TextBox病名.Text = "胃潰瘍"
-        b.Button病名.Visible = True
-        Assert.Equal("胃潰瘍を登録しました。", Messages(Sub() b.Button病名.PerformClick(), DialogResult.Yes).First())
+        clone病名_症状登録.ComboBox診療科目.SelectedIndex = 3
+        clone病名_症状登録.TextBox病名.Text = "胃潰瘍"
+        clone病名_症状登録.Button病名.Visible = True
+        Assert.Equal("胃潰瘍を登録しました。", Messages(Sub() clone病名_症状登録.Button病名.PerformClick(), DialogResult.Yes).First())
 
         StartWindow().病名症状検索用語登録ToolStripMenuItem.PerformClick()
-        b.ComboBox診療科目.SelectedIndex = 0
-        b.TextBox症状.Text = "めまい"
-        b.Button症状.Visible = True
-        Assert.Equal("めまいを登録しました。", Messages(Sub() b.Button症状.PerformClick(), DialogResult.Yes).First())
+        clone病名_症状登録.ComboBox診療科目.SelectedIndex = 0
+        clone病名_症状登録.TextBox症状.Text = "めまい"
+        clone病名_症状登録.Button症状.Visible = True
+        Assert.Equal("めまいを登録しました。", Messages(Sub() clone病名_症状登録.Button症状.PerformClick(), DialogResult.Yes).First())
 
         StartWindow().病名症状検索用語登録ToolStripMenuItem.PerformClick()
-        b.ComboBox診療科目.SelectedIndex = 0
-        b.Button病名.Visible = True
-        b.Button症状.Visible = True
-        Assert.Empty(Messages(Sub() b.Button病名.PerformClick()))
-        Assert.Empty(Messages(Sub() b.Button症状.PerformClick()))
+        clone病名_症状登録.ComboBox診療科目.SelectedIndex = 0
+        clone病名_症状登録.Button病名.Visible = True
+        clone病名_症状登録.Button症状.Visible = True
+        Assert.Empty(Messages(Sub() clone病名_症状登録.Button病名.PerformClick()))
+        Assert.Empty(Messages(Sub() clone病名_症状登録.Button症状.PerformClick()))
 
         Assert.Equal({"4|胃潰瘍"}, Rows("SELECT 診療科ID, 登録病名 FROM 病名登録データ"))
         Assert.Equal({"1|めまい"}, Rows("SELECT 診療科ID, 登録症状 FROM 症状登録データ"))

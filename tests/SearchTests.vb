@@ -128,14 +128,14 @@ Public Class SearchTests
         NewDatabase(Terms & Food(1, "ダイコン", "涼･甘", "気虚", 適応病名:="高血圧") & Food(2, "ゴボウ", "寒･苦", "気虚", 禁忌弁証名:="気虚"))
         DiseaseSearch("温", "気虚", True, True).Button食材名リストの印刷.PerformClick()
 
-        Dim sheet As Form食材指導箋 = g食材指導箋弁証弁証と病名症状から
+        Dim sheet As Form食材指導箋 = g食材指導箋弁証と病名症状から
         Assert.Equal("寒熱は「温」で、「気虚」", sheet.Label弁証名.Text)
         Assert.Equal("高血圧･冷え", sheet.Label病名症状.Text)
         Assert.Equal("ダイコン,  ", sheet.Label病気症状から見て体質にやさしい食品.Text)
         Assert.Equal("ゴボウ,  ", sheet.Label量を控えたい食材.Text)
 
         Assert.NotNull(NewPdf(Sub() sheet.Button1.PerformClick()))
-        Assert.Null(g食材指導箋弁証弁証と病名症状から)
+        Assert.Null(g食材指導箋弁証と病名症状から)
     End Sub
 
     ''' <summary>
