@@ -32,7 +32,7 @@ Partial Class Form食材指導箋
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox量を控えたい食材 = New System.Windows.Forms.GroupBox()
         Me.Label量を控えたい食材 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button印刷 = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.GroupBox病気症状から見て体質にやさしい食品 = New System.Windows.Forms.GroupBox()
         Me.Label病気症状から見て体質にやさしい食品 = New System.Windows.Forms.Label()
@@ -164,16 +164,16 @@ Partial Class Form食材指導箋
             "大根" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "発破" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "なにか"
         Me.Label量を控えたい食材.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'Button1
+        'Button印刷
         '
-        Me.Button1.Font = New System.Drawing.Font("ＭＳ 明朝", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.Location = New System.Drawing.Point(776, 11)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(111, 69)
-        Me.Button1.TabIndex = 11
-        Me.Button1.Text = "指導箋" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "B5用紙" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "印刷"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button印刷.Font = New System.Drawing.Font("ＭＳ 明朝", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button印刷.Location = New System.Drawing.Point(776, 11)
+        Me.Button印刷.Margin = New System.Windows.Forms.Padding(4)
+        Me.Button印刷.Name = "Button印刷"
+        Me.Button印刷.Size = New System.Drawing.Size(111, 69)
+        Me.Button印刷.TabIndex = 11
+        Me.Button印刷.Text = "指導箋" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "B5用紙" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "印刷"
+        Me.Button印刷.UseVisualStyleBackColor = True
         '
         'GroupBox2
         '
@@ -232,7 +232,7 @@ Partial Class Form食材指導箋
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox病気症状から見て体質にやさしい食品)
         Me.Controls.Add(Me.GroupBox2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button印刷)
         Me.Controls.Add(Me.GroupBox量を控えたい食材)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Label2)
@@ -267,7 +267,7 @@ Partial Class Form食材指導箋
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox量を控えたい食材 As System.Windows.Forms.GroupBox
     Friend WithEvents Label量を控えたい食材 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button印刷 As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox病気症状から見て体質にやさしい食品 As System.Windows.Forms.GroupBox
     Friend WithEvents Label病気症状から見て体質にやさしい食品 As System.Windows.Forms.Label

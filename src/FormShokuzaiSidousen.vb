@@ -8,10 +8,10 @@ Public Class Form食材指導箋
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button印刷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button印刷.Click
         ' Hidden and repainted before capture because the print is a copy of the form's on-screen
         ' pixels.
-        Button1.Visible = False
+        Button印刷.Visible = False
         Me.Refresh()
         Me.PrintForm(Me)
         Me.Close()

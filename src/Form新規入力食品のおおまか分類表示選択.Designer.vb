@@ -23,7 +23,7 @@ Partial Class Form新規入力食品のおおまか分類表示選択
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.ListBox食材のおおまかな分類 = New System.Windows.Forms.ListBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button決定 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label選択された分類名 = New System.Windows.Forms.Label()
         Me.Label食材のおおまかな分類の数字 = New System.Windows.Forms.Label()
@@ -40,16 +40,16 @@ Partial Class Form新規入力食品のおおまか分類表示選択
         Me.ListBox食材のおおまかな分類.Size = New System.Drawing.Size(213, 379)
         Me.ListBox食材のおおまかな分類.TabIndex = 1
         '
-        'Button1
+        'Button決定
         '
-        Me.Button1.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.Location = New System.Drawing.Point(281, 215)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(144, 76)
-        Me.Button1.TabIndex = 2
-        Me.Button1.Text = "決 定"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button決定.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button決定.Location = New System.Drawing.Point(281, 215)
+        Me.Button決定.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Button決定.Name = "Button決定"
+        Me.Button決定.Size = New System.Drawing.Size(144, 76)
+        Me.Button決定.TabIndex = 2
+        Me.Button決定.Text = "決 定"
+        Me.Button決定.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -94,7 +94,7 @@ Partial Class Form新規入力食品のおおまか分類表示選択
         Me.Controls.Add(Me.Label食材のおおまかな分類の数字)
         Me.Controls.Add(Me.Label選択された分類名)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button決定)
         Me.Controls.Add(Me.ListBox食材のおおまかな分類)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -105,7 +105,7 @@ Partial Class Form新規入力食品のおおまか分類表示選択
 
     End Sub
     Friend WithEvents ListBox食材のおおまかな分類 As System.Windows.Forms.ListBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button決定 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label選択された分類名 As System.Windows.Forms.Label
     Friend WithEvents Label食材のおおまかな分類の数字 As System.Windows.Forms.Label

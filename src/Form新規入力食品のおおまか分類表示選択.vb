@@ -7,7 +7,7 @@ Public Class Form新規入力食品のおおまか分類表示選択
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button決定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button決定.Click
 
         ' 未定 is the label's initial text, kept until an item is chosen.
         If Label選択された分類名.Text = "未定" Then MsgBox("リストから選んでください") : Exit Sub

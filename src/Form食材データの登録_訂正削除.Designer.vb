@@ -141,7 +141,7 @@ Partial Class Form食材データの登録_訂正削除
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.Labelおおまか分類表示 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button大まか分類変更 = New System.Windows.Forms.Button()
         Me.ButtonCancel = New System.Windows.Forms.Button()
         CType(Me.DataGridView食材データ参考表示, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabControl処理選択.SuspendLayout()
@@ -1685,16 +1685,16 @@ Partial Class Form食材データの登録_訂正削除
         Me.Labelおおまか分類表示.TabIndex = 13
         Me.Labelおおまか分類表示.Text = "   "
         '
-        'Button1
+        'Button大まか分類変更
         '
-        Me.Button1.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.Location = New System.Drawing.Point(73, 56)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(105, 101)
-        Me.Button1.TabIndex = 14
-        Me.Button1.Text = "おおまかな分類を変更"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button大まか分類変更.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button大まか分類変更.Location = New System.Drawing.Point(73, 56)
+        Me.Button大まか分類変更.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Button大まか分類変更.Name = "Button大まか分類変更"
+        Me.Button大まか分類変更.Size = New System.Drawing.Size(105, 101)
+        Me.Button大まか分類変更.TabIndex = 14
+        Me.Button大まか分類変更.Text = "おおまかな分類を変更"
+        Me.Button大まか分類変更.UseVisualStyleBackColor = True
         '
         'ButtonCancel
         '
@@ -1712,7 +1712,7 @@ Partial Class Form食材データの登録_訂正削除
         Me.ClientSize = New System.Drawing.Size(1305, 914)
         Me.Controls.Add(Me.ButtonCancel)
         Me.Controls.Add(Me.ListBox食材のおおまかな分類)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button大まか分類変更)
         Me.Controls.Add(Me.Labelおおまか分類表示)
         Me.Controls.Add(Me.Label26)
         Me.Controls.Add(Me.Label25)

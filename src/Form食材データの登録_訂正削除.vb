@@ -466,7 +466,7 @@ Partial Public Class Form食材データの登録_訂正削除
         ' The edit fields are filled from grid columns 0 to 8 in the same order they were loaded. An
         ' empty (NULL) field reads as blank through GF.
         TextBox変更食材名.Text = CStr(DataGridView食材データ参考表示(0, iRowNo).Value)
-        Me.Button1.Text = DataGridView食材データ参考表示(0, iRowNo).Value + "の、おおまかな分類を変更"
+        Me.Button大まか分類変更.Text = DataGridView食材データ参考表示(0, iRowNo).Value + "の、おおまかな分類を変更"
 
         TextBox更新性味.Text = GF(DataGridView食材データ参考表示(1, iRowNo).Value)
         TextBox更新経絡.Text = GF(DataGridView食材データ参考表示(2, iRowNo).Value)

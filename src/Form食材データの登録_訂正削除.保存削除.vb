@@ -171,7 +171,7 @@ Partial Public Class Form食材データの登録_訂正削除
     ''' <summary>
     ''' Shows the category list so a category can be picked.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button大まか分類変更_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button大まか分類変更.Click
         ListBox食材のおおまかな分類.Visible = True
     End Sub
 

@@ -69,6 +69,6 @@ Partial Class Form食材データの登録_訂正削除
     Friend WithEvents ColumnID As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column検索平仮名 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Labelおおまか分類表示 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button大まか分類変更 As System.Windows.Forms.Button
     Friend WithEvents ButtonCancel As System.Windows.Forms.Button
 End Class

@@ -35,7 +35,7 @@ Partial Class Form食材データ表示
         Me.Label適応弁証名 = New System.Windows.Forms.Label()
         Me.Label禁忌弁証名 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button閉じる = New System.Windows.Forms.Button()
         Me.TextBox食品機能 = New System.Windows.Forms.TextBox()
         Me.TextBox注意点 = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
@@ -183,15 +183,15 @@ Partial Class Form食材データ表示
         Me.Label3.TabIndex = 14
         Me.Label3.Text = "────────────────────────────────────────"
         '
-        'Button1
+        'Button閉じる
         '
-        Me.Button1.Location = New System.Drawing.Point(611, 10)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(44, 68)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "閉" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "じ" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "る"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button閉じる.Location = New System.Drawing.Point(611, 10)
+        Me.Button閉じる.Margin = New System.Windows.Forms.Padding(4)
+        Me.Button閉じる.Name = "Button閉じる"
+        Me.Button閉じる.Size = New System.Drawing.Size(44, 68)
+        Me.Button閉じる.TabIndex = 0
+        Me.Button閉じる.Text = "閉" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "じ" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "る"
+        Me.Button閉じる.UseVisualStyleBackColor = True
         '
         'TextBox食品機能
         '
@@ -220,7 +220,7 @@ Partial Class Form食材データ表示
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(673, 350)
         Me.Controls.Add(Me.TextBox食品機能)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button閉じる)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label禁忌弁証名)
         Me.Controls.Add(Me.Label適応弁証名)
@@ -258,7 +258,7 @@ Partial Class Form食材データ表示
     Friend WithEvents Label適応弁証名 As System.Windows.Forms.Label
     Friend WithEvents Label禁忌弁証名 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button閉じる As System.Windows.Forms.Button
     Friend WithEvents TextBox食品機能 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox注意点 As System.Windows.Forms.TextBox
 End Class

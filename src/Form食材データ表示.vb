@@ -37,7 +37,7 @@ Public Class Form食材データ表示
 
         Me.TopMost = True
     End Sub
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button閉じる_Click(sender As System.Object, e As System.EventArgs) Handles Button閉じる.Click
         Me.Close()
         ' Cleared so the reference no longer points at this closed form.
         clone食材データ表示 = Nothing

@@ -2,10 +2,10 @@ Imports System.Windows.Forms
 Imports System.drawing.Printing
 Public Class Form食材指導箋弁証のみ
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button印刷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button印刷.Click
         ' Hide the button first and repaint the form. The capture copies on-screen pixels, so the
         ' button would otherwise appear on the printout.
-        Button1.Visible = False '印刷禁止
+        Button印刷.Visible = False '印刷禁止
         Me.Refresh()
         PrintForm(Me)
         Me.Close()

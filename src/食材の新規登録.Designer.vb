@@ -75,7 +75,7 @@ Partial Class 食材の新規登録
         Me.LabelCancel経絡編集 = New System.Windows.Forms.Label()
         Me.GroupBox禁忌弁証名 = New System.Windows.Forms.GroupBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.Label45 = New System.Windows.Forms.Label()
+        Me.LabelCancel禁忌弁証名編集 = New System.Windows.Forms.Label()
         Me.TextBox禁忌弁証名 = New System.Windows.Forms.TextBox()
         Me.ComboBox禁忌弁証名候補 = New System.Windows.Forms.ComboBox()
         Me.Label38 = New System.Windows.Forms.Label()
@@ -94,7 +94,7 @@ Partial Class 食材の新規登録
         Me.Label37 = New System.Windows.Forms.Label()
         Me.Label39 = New System.Windows.Forms.Label()
         Me.Panel適応弁証名編集 = New System.Windows.Forms.Panel()
-        Me.Label41 = New System.Windows.Forms.Label()
+        Me.LabelCancel適応弁証名編集 = New System.Windows.Forms.Label()
         Me.Button禁忌弁証名 = New System.Windows.Forms.Button()
         Me.Button適応弁証名 = New System.Windows.Forms.Button()
         Me.Label禁忌弁証名 = New System.Windows.Forms.Label()
@@ -1031,23 +1031,23 @@ Partial Class 食材の新規登録
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.Red
-        Me.Panel1.Controls.Add(Me.Label45)
+        Me.Panel1.Controls.Add(Me.LabelCancel禁忌弁証名編集)
         Me.Panel1.Location = New System.Drawing.Point(319, 19)
         Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(24, 20)
         Me.Panel1.TabIndex = 71
         '
-        'Label45
+        'LabelCancel禁忌弁証名編集
         '
-        Me.Label45.AutoSize = True
-        Me.Label45.ForeColor = System.Drawing.Color.White
-        Me.Label45.Location = New System.Drawing.Point(-4, 0)
-        Me.Label45.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(30, 20)
-        Me.Label45.TabIndex = 0
-        Me.Label45.Text = "×"
+        Me.LabelCancel禁忌弁証名編集.AutoSize = True
+        Me.LabelCancel禁忌弁証名編集.ForeColor = System.Drawing.Color.White
+        Me.LabelCancel禁忌弁証名編集.Location = New System.Drawing.Point(-4, 0)
+        Me.LabelCancel禁忌弁証名編集.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.LabelCancel禁忌弁証名編集.Name = "LabelCancel禁忌弁証名編集"
+        Me.LabelCancel禁忌弁証名編集.Size = New System.Drawing.Size(30, 20)
+        Me.LabelCancel禁忌弁証名編集.TabIndex = 0
+        Me.LabelCancel禁忌弁証名編集.Text = "×"
         '
         'TextBox禁忌弁証名
         '
@@ -1258,23 +1258,23 @@ Partial Class 食材の新規登録
         'Panel適応弁証名編集
         '
         Me.Panel適応弁証名編集.BackColor = System.Drawing.Color.Red
-        Me.Panel適応弁証名編集.Controls.Add(Me.Label41)
+        Me.Panel適応弁証名編集.Controls.Add(Me.LabelCancel適応弁証名編集)
         Me.Panel適応弁証名編集.Location = New System.Drawing.Point(319, 9)
         Me.Panel適応弁証名編集.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel適応弁証名編集.Name = "Panel適応弁証名編集"
         Me.Panel適応弁証名編集.Size = New System.Drawing.Size(24, 20)
         Me.Panel適応弁証名編集.TabIndex = 2
         '
-        'Label41
+        'LabelCancel適応弁証名編集
         '
-        Me.Label41.AutoSize = True
-        Me.Label41.ForeColor = System.Drawing.Color.White
-        Me.Label41.Location = New System.Drawing.Point(-4, 0)
-        Me.Label41.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(30, 20)
-        Me.Label41.TabIndex = 0
-        Me.Label41.Text = "×"
+        Me.LabelCancel適応弁証名編集.AutoSize = True
+        Me.LabelCancel適応弁証名編集.ForeColor = System.Drawing.Color.White
+        Me.LabelCancel適応弁証名編集.Location = New System.Drawing.Point(-4, 0)
+        Me.LabelCancel適応弁証名編集.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.LabelCancel適応弁証名編集.Name = "LabelCancel適応弁証名編集"
+        Me.LabelCancel適応弁証名編集.Size = New System.Drawing.Size(30, 20)
+        Me.LabelCancel適応弁証名編集.TabIndex = 0
+        Me.LabelCancel適応弁証名編集.Text = "×"
         '
         'Button禁忌弁証名
         '

@@ -508,7 +508,7 @@ Partial Public Class 食材の新規登録
 
     End Sub
 
-    Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label41.Click
+    Private Sub LabelCancel適応弁証名編集_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCancel適応弁証名編集.Click
         GroupBox適応弁証名編集.Visible = False
     End Sub
 
@@ -563,7 +563,7 @@ Partial Public Class 食材の新規登録
     End Sub
 
 
-    Private Sub Label45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label45.Click
+    Private Sub LabelCancel禁忌弁証名編集_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCancel禁忌弁証名編集.Click
         GroupBox禁忌弁証名.Visible = False
     End Sub
 

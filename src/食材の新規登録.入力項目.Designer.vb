@@ -11,7 +11,7 @@ Partial Class 食材の新規登録
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents Panel適応弁証名編集 As System.Windows.Forms.Panel
-    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents LabelCancel適応弁証名編集 As System.Windows.Forms.Label
     Friend WithEvents Button禁忌弁証名 As System.Windows.Forms.Button
     Friend WithEvents Button適応弁証名 As System.Windows.Forms.Button
     Friend WithEvents Label禁忌弁証名 As System.Windows.Forms.Label

@@ -56,7 +56,7 @@ Partial Class 食材の新規登録
     Friend WithEvents LabelCancel性味編集 As System.Windows.Forms.Label
     Friend WithEvents GroupBox禁忌弁証名 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents LabelCancel禁忌弁証名編集 As System.Windows.Forms.Label
     Friend WithEvents TextBox禁忌弁証名 As System.Windows.Forms.TextBox
     Friend WithEvents ComboBox禁忌弁証名候補 As System.Windows.Forms.ComboBox
     Friend WithEvents Label38 As System.Windows.Forms.Label

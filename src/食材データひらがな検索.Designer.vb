@@ -7,7 +7,7 @@ Partial Class 食材データひらがな検索
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(食材データひらがな検索))
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TextBoxひらがな検索 = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.DataGridViewひらがな検索結果表示 = New System.Windows.Forms.DataGridView()
         Me.Column食材名 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -96,11 +96,11 @@ Partial Class 食材データひらがな検索
         Me.LabelCancel性味編集 = New System.Windows.Forms.Label()
         Me.GroupBox禁忌弁証名 = New System.Windows.Forms.GroupBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.Label45 = New System.Windows.Forms.Label()
+        Me.LabelCancel禁忌弁証名編集 = New System.Windows.Forms.Label()
         Me.TextBox禁忌弁証名 = New System.Windows.Forms.TextBox()
         Me.ComboBox禁忌弁証名候補 = New System.Windows.Forms.ComboBox()
         Me.Label38 = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button禁忌弁証名決定 = New System.Windows.Forms.Button()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.Label42 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
@@ -109,13 +109,13 @@ Partial Class 食材データひらがな検索
         Me.TextBox適応弁証名 = New System.Windows.Forms.TextBox()
         Me.ComboBox適応弁証名候補 = New System.Windows.Forms.ComboBox()
         Me.Label33 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button適応弁証名決定 = New System.Windows.Forms.Button()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.Label39 = New System.Windows.Forms.Label()
         Me.Panel適応弁証名編集 = New System.Windows.Forms.Panel()
-        Me.Label41 = New System.Windows.Forms.Label()
+        Me.LabelCancel適応弁証名編集 = New System.Windows.Forms.Label()
         Me.Button禁忌弁証名 = New System.Windows.Forms.Button()
         Me.Button適応弁証名 = New System.Windows.Forms.Button()
         Me.Label禁忌弁証名 = New System.Windows.Forms.Label()
@@ -168,15 +168,15 @@ Partial Class 食材データひらがな検索
         Me.Panel適応弁証名編集.SuspendLayout()
         Me.SuspendLayout()
         '
-        'TextBox1
+        'TextBoxひらがな検索
         '
-        Me.TextBox1.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.TextBox1.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.TextBox1.Location = New System.Drawing.Point(7, 76)
-        Me.TextBox1.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(156, 27)
-        Me.TextBox1.TabIndex = 0
+        Me.TextBoxひらがな検索.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBoxひらがな検索.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+        Me.TextBoxひらがな検索.Location = New System.Drawing.Point(7, 76)
+        Me.TextBoxひらがな検索.Margin = New System.Windows.Forms.Padding(4)
+        Me.TextBoxひらがな検索.Name = "TextBoxひらがな検索"
+        Me.TextBoxひらがな検索.Size = New System.Drawing.Size(156, 27)
+        Me.TextBoxひらがな検索.TabIndex = 0
         '
         'Label1
         '
@@ -1196,7 +1196,7 @@ Partial Class 食材データひらがな検索
         Me.GroupBox禁忌弁証名.Controls.Add(Me.TextBox禁忌弁証名)
         Me.GroupBox禁忌弁証名.Controls.Add(Me.ComboBox禁忌弁証名候補)
         Me.GroupBox禁忌弁証名.Controls.Add(Me.Label38)
-        Me.GroupBox禁忌弁証名.Controls.Add(Me.Button2)
+        Me.GroupBox禁忌弁証名.Controls.Add(Me.Button禁忌弁証名決定)
         Me.GroupBox禁忌弁証名.Controls.Add(Me.Label40)
         Me.GroupBox禁忌弁証名.Controls.Add(Me.Label42)
         Me.GroupBox禁忌弁証名.Controls.Add(Me.Label43)
@@ -1215,23 +1215,23 @@ Partial Class 食材データひらがな検索
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.Red
-        Me.Panel1.Controls.Add(Me.Label45)
+        Me.Panel1.Controls.Add(Me.LabelCancel禁忌弁証名編集)
         Me.Panel1.Location = New System.Drawing.Point(319, 19)
         Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(24, 20)
         Me.Panel1.TabIndex = 71
         '
-        'Label45
+        'LabelCancel禁忌弁証名編集
         '
-        Me.Label45.AutoSize = True
-        Me.Label45.ForeColor = System.Drawing.Color.White
-        Me.Label45.Location = New System.Drawing.Point(-4, 0)
-        Me.Label45.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(30, 20)
-        Me.Label45.TabIndex = 0
-        Me.Label45.Text = "×"
+        Me.LabelCancel禁忌弁証名編集.AutoSize = True
+        Me.LabelCancel禁忌弁証名編集.ForeColor = System.Drawing.Color.White
+        Me.LabelCancel禁忌弁証名編集.Location = New System.Drawing.Point(-4, 0)
+        Me.LabelCancel禁忌弁証名編集.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.LabelCancel禁忌弁証名編集.Name = "LabelCancel禁忌弁証名編集"
+        Me.LabelCancel禁忌弁証名編集.Size = New System.Drawing.Size(30, 20)
+        Me.LabelCancel禁忌弁証名編集.TabIndex = 0
+        Me.LabelCancel禁忌弁証名編集.Text = "×"
         '
         'TextBox禁忌弁証名
         '
@@ -1267,18 +1267,18 @@ Partial Class 食材データひらがな検索
         Me.Label38.TabIndex = 68
         Me.Label38.Text = "禁忌弁証名候補のVマークを" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "クリックして、選択してください"
         '
-        'Button2
+        'Button禁忌弁証名決定
         '
-        Me.Button2.Font = New System.Drawing.Font("ＭＳ 明朝", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button2.ForeColor = System.Drawing.Color.Red
-        Me.Button2.Location = New System.Drawing.Point(292, 110)
-        Me.Button2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(53, 25)
-        Me.Button2.TabIndex = 67
-        Me.Button2.Text = "決定"
-        Me.Button2.TextAlign = System.Drawing.ContentAlignment.TopRight
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button禁忌弁証名決定.Font = New System.Drawing.Font("ＭＳ 明朝", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button禁忌弁証名決定.ForeColor = System.Drawing.Color.Red
+        Me.Button禁忌弁証名決定.Location = New System.Drawing.Point(292, 110)
+        Me.Button禁忌弁証名決定.Margin = New System.Windows.Forms.Padding(4)
+        Me.Button禁忌弁証名決定.Name = "Button禁忌弁証名決定"
+        Me.Button禁忌弁証名決定.Size = New System.Drawing.Size(53, 25)
+        Me.Button禁忌弁証名決定.TabIndex = 67
+        Me.Button禁忌弁証名決定.Text = "決定"
+        Me.Button禁忌弁証名決定.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Button禁忌弁証名決定.UseVisualStyleBackColor = True
         '
         'Label40
         '
@@ -1330,7 +1330,7 @@ Partial Class 食材データひらがな検索
         Me.GroupBox適応弁証名編集.Controls.Add(Me.TextBox適応弁証名)
         Me.GroupBox適応弁証名編集.Controls.Add(Me.ComboBox適応弁証名候補)
         Me.GroupBox適応弁証名編集.Controls.Add(Me.Label33)
-        Me.GroupBox適応弁証名編集.Controls.Add(Me.Button1)
+        Me.GroupBox適応弁証名編集.Controls.Add(Me.Button適応弁証名決定)
         Me.GroupBox適応弁証名編集.Controls.Add(Me.Label35)
         Me.GroupBox適応弁証名編集.Controls.Add(Me.Label36)
         Me.GroupBox適応弁証名編集.Controls.Add(Me.Label37)
@@ -1381,18 +1381,18 @@ Partial Class 食材データひらがな検索
         Me.Label33.TabIndex = 68
         Me.Label33.Text = "適応弁証名候補の" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Vマークをクリックして、" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "選択してください"
         '
-        'Button1
+        'Button適応弁証名決定
         '
-        Me.Button1.Font = New System.Drawing.Font("ＭＳ 明朝", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.Red
-        Me.Button1.Location = New System.Drawing.Point(289, 115)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(53, 25)
-        Me.Button1.TabIndex = 67
-        Me.Button1.Text = "決定"
-        Me.Button1.TextAlign = System.Drawing.ContentAlignment.TopRight
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button適応弁証名決定.Font = New System.Drawing.Font("ＭＳ 明朝", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button適応弁証名決定.ForeColor = System.Drawing.Color.Red
+        Me.Button適応弁証名決定.Location = New System.Drawing.Point(289, 115)
+        Me.Button適応弁証名決定.Margin = New System.Windows.Forms.Padding(4)
+        Me.Button適応弁証名決定.Name = "Button適応弁証名決定"
+        Me.Button適応弁証名決定.Size = New System.Drawing.Size(53, 25)
+        Me.Button適応弁証名決定.TabIndex = 67
+        Me.Button適応弁証名決定.Text = "決定"
+        Me.Button適応弁証名決定.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Button適応弁証名決定.UseVisualStyleBackColor = True
         '
         'Label35
         '
@@ -1442,23 +1442,23 @@ Partial Class 食材データひらがな検索
         'Panel適応弁証名編集
         '
         Me.Panel適応弁証名編集.BackColor = System.Drawing.Color.Red
-        Me.Panel適応弁証名編集.Controls.Add(Me.Label41)
+        Me.Panel適応弁証名編集.Controls.Add(Me.LabelCancel適応弁証名編集)
         Me.Panel適応弁証名編集.Location = New System.Drawing.Point(319, 9)
         Me.Panel適応弁証名編集.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel適応弁証名編集.Name = "Panel適応弁証名編集"
         Me.Panel適応弁証名編集.Size = New System.Drawing.Size(24, 20)
         Me.Panel適応弁証名編集.TabIndex = 2
         '
-        'Label41
+        'LabelCancel適応弁証名編集
         '
-        Me.Label41.AutoSize = True
-        Me.Label41.ForeColor = System.Drawing.Color.White
-        Me.Label41.Location = New System.Drawing.Point(-4, 0)
-        Me.Label41.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(30, 20)
-        Me.Label41.TabIndex = 0
-        Me.Label41.Text = "×"
+        Me.LabelCancel適応弁証名編集.AutoSize = True
+        Me.LabelCancel適応弁証名編集.ForeColor = System.Drawing.Color.White
+        Me.LabelCancel適応弁証名編集.Location = New System.Drawing.Point(-4, 0)
+        Me.LabelCancel適応弁証名編集.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.LabelCancel適応弁証名編集.Name = "LabelCancel適応弁証名編集"
+        Me.LabelCancel適応弁証名編集.Size = New System.Drawing.Size(30, 20)
+        Me.LabelCancel適応弁証名編集.TabIndex = 0
+        Me.LabelCancel適応弁証名編集.Text = "×"
         '
         'Button禁忌弁証名
         '
@@ -1857,7 +1857,7 @@ Partial Class 食材データひらがな検索
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.DataGridViewひらがな検索結果表示)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.TextBoxひらがな検索)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button新規登録)
         Me.Controls.Add(Me.Label52)

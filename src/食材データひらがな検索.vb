@@ -3,11 +3,11 @@ Imports System.Data.OleDb
 Partial Public Class 食材データひらがな検索
     Inherits System.Windows.Forms.Form
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
+    Private Sub TextBoxひらがな検索_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxひらがな検索.KeyPress
 
         ' Search runs only on Enter with a non-empty box. Other keys pass through to the text box
         ' unchanged.
-        If TextBox1.Text = "" Then
+        If TextBoxひらがな検索.Text = "" Then
             Exit Sub
         End If
         If e.KeyChar <> ChrW(Keys.Return) Then
@@ -32,7 +32,7 @@ Partial Public Class 食材データひらがな検索
         ' OLE DB binds ? placeholders by position, not by name, so this value fills the single ?
         ' in the WHERE clause. Wrapping it in % makes a substring match: "にん" finds any reading
         ' containing it.
-        command.Parameters.AddWithValue("?", "%" & TextBox1.Text & "%")
+        command.Parameters.AddWithValue("?", "%" & TextBoxひらがな検索.Text & "%")
 
         reader = command.ExecuteReader
         While reader.Read

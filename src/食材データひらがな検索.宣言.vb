@@ -38,20 +38,20 @@ Partial Public Class 食材データひらがな検索
     Friend WithEvents Button適応弁証名 As System.Windows.Forms.Button
     Friend WithEvents GroupBox適応弁証名編集 As System.Windows.Forms.GroupBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button適応弁証名決定 As System.Windows.Forms.Button
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents Panel適応弁証名編集 As System.Windows.Forms.Panel
-    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents LabelCancel適応弁証名編集 As System.Windows.Forms.Label
     Friend WithEvents TextBox適応弁証名 As System.Windows.Forms.TextBox
     Friend WithEvents ComboBox適応弁証名候補 As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox禁忌弁証名 As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox禁忌弁証名 As System.Windows.Forms.TextBox
     Friend WithEvents ComboBox禁忌弁証名候補 As System.Windows.Forms.ComboBox
     Friend WithEvents Label38 As System.Windows.Forms.Label
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button禁忌弁証名決定 As System.Windows.Forms.Button
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents Label42 As System.Windows.Forms.Label
     Friend WithEvents Label43 As System.Windows.Forms.Label
@@ -72,7 +72,7 @@ Partial Public Class 食材データひらがな検索
     Friend WithEvents Panel適応病名 As System.Windows.Forms.Panel
     Friend WithEvents Label適応病名編集 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents LabelCancel禁忌弁証名編集 As System.Windows.Forms.Label
     Friend WithEvents Button適応病名編集 As System.Windows.Forms.Button
     Friend WithEvents Label49 As System.Windows.Forms.Label
     Friend WithEvents Button適応症状編集 As System.Windows.Forms.Button

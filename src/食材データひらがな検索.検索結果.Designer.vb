@@ -1,7 +1,7 @@
 Partial Class 食材データひらがな検索
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxひらがな検索 As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents DataGridViewひらがな検索結果表示 As System.Windows.Forms.DataGridView
     Friend WithEvents Column食材名 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class 食材データひらがな検索
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button適応弁証名決定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button適応弁証名決定.Click
         GroupBox適応弁証名編集.Visible = False
         Label適応弁証名.Text = TextBox適応弁証名.Text
         ' Moves the edit button 5 pixels right of the label so it follows the label's width after
@@ -12,18 +12,18 @@ Partial Public Class 食材データひらがな検索
     End Sub
 
     '適応した弁証名の編集画面を閉じる
-    Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label41.Click
+    Private Sub LabelCancel適応弁証名編集_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCancel適応弁証名編集.Click
         GroupBox適応弁証名編集.Visible = False
     End Sub
 
 
     '禁忌した弁証名の編集画面を閉じる
-    Private Sub Label45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label45.Click
+    Private Sub LabelCancel禁忌弁証名編集_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCancel禁忌弁証名編集.Click
         GroupBox禁忌弁証名.Visible = False
     End Sub
 
     '禁忌弁証名の編集結果を表示する
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button禁忌弁証名決定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button禁忌弁証名決定.Click
         GroupBox禁忌弁証名.Visible = False
         Label禁忌弁証名.Text = TextBox禁忌弁証名.Text
         ' Same placement rule as the suitable-pattern button.
@@ -293,7 +293,7 @@ Partial Public Class 食材データひらがな検索
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBoxひらがな検索_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxひらがな検索.TextChanged
 
     End Sub
 

@@ -19,8 +19,8 @@ Public Class EditingTests
     Private Function HiraganaSearch(hiragana As String) As 食材データひらがな検索
         StartWindow().食材がどの分類にはいるかの検索ToolStripMenuItem.PerformClick()
         Dim search As 食材データひらがな検索 = clone食材データひらがな検索
-        search.TextBox1.Text = hiragana
-        PressEnter(search.TextBox1)
+        search.TextBoxひらがな検索.Text = hiragana
+        PressEnter(search.TextBoxひらがな検索)
         Return search
     End Function
 
@@ -37,7 +37,7 @@ Public Class EditingTests
         clone文字入力_for_New_Data.Button決定.PerformClick()
         WaitFor(Function() clone新規入力食品のおおまか分類表示選択 IsNot Nothing AndAlso clone新規入力食品のおおまか分類表示選択.Visible)
         clone新規入力食品のおおまか分類表示選択.ListBox食材のおおまかな分類.SelectedIndex = group
-        clone新規入力食品のおおまか分類表示選択.Button1.PerformClick()
+        clone新規入力食品のおおまか分類表示選択.Button決定.PerformClick()
         WaitFor(Function() clone食材の新規登録.Visible)
         Return clone食材の新規登録
     End Function
@@ -76,11 +76,11 @@ Public Class EditingTests
         search.Button適応弁証名.PerformClick()
         search.TextBox適応弁証名.Text = ""
         Pick(search.ComboBox適応弁証名候補, "陽虚")
-        search.Button1.PerformClick()
+        search.Button適応弁証名決定.PerformClick()
         search.Button禁忌弁証名.PerformClick()
         search.TextBox禁忌弁証名.Text = ""
         Pick(search.ComboBox禁忌弁証名候補, "陰虚")
-        search.Button2.PerformClick()
+        search.Button禁忌弁証名決定.PerformClick()
         search.Button適応病名.PerformClick()
         search.TextBox病名.Text = ""
         search.ListBox診療科1.SelectedIndex = 0

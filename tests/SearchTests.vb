@@ -83,7 +83,7 @@ Public Class SearchTests
         Assert.Equal("ショウガ,  アジ,  ", sheet.Label体質にやさしい食材.Text)
         Assert.Equal("ゴボウ,  ネギ,  ", sheet.Label量を控えたい食材.Text)
 
-        Assert.NotNull(NewPdf(Sub() sheet.Button1.PerformClick()))
+        Assert.NotNull(NewPdf(Sub() sheet.Button印刷.PerformClick()))
         Assert.True(sheet.IsDisposed)
     End Sub
 
@@ -134,7 +134,7 @@ Public Class SearchTests
         Assert.Equal("ダイコン,  ", sheet.Label病気症状から見て体質にやさしい食品.Text)
         Assert.Equal("ゴボウ,  ", sheet.Label量を控えたい食材.Text)
 
-        Assert.NotNull(NewPdf(Sub() sheet.Button1.PerformClick()))
+        Assert.NotNull(NewPdf(Sub() sheet.Button印刷.PerformClick()))
         Assert.Null(g食材指導箋弁証と病名症状から)
     End Sub
 
