@@ -418,7 +418,6 @@ NextInStanceOfWhile:
         ' the columns selected here.
         reader = command.ExecuteReader()
 
-        Dim 禁忌弁証名 As String
         Dim I As Integer
         While reader.Read()
 
@@ -483,8 +482,6 @@ NextInStanceOfWhile:
 
             '弁証禁忌の選択
             For I = 0 To aryNum - 1
-
-                禁忌弁証名 = GF(reader("禁忌弁証名"))
 
                 ' A row whose 禁忌弁証名 reads as empty through GF is never flagged for a pattern.
                 If GF(reader("禁忌弁証名")) <> "" Then
@@ -861,7 +858,6 @@ NextInStanceOfWhile:
     ''' </summary>
     Private Sub DataGridView八綱弁証検索結果_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView八綱弁証検索結果.CellClick
 
-        Dim X As Integer = DataGridView八綱弁証検索結果.CurrentCellAddress.X
         Dim Y As Integer = DataGridView八綱弁証検索結果.CurrentCellAddress.Y
         If Y < 0 OrElse DataGridView八綱弁証検索結果.Rows(Y).IsNewRow Then Exit Sub
 
@@ -875,7 +871,6 @@ NextInStanceOfWhile:
 
     Private Sub DataGridView八綱弁証禁忌検索結果_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView八綱弁証禁忌検索結果.CellClick
 
-        Dim X As Integer = DataGridView八綱弁証禁忌検索結果.CurrentCellAddress.X
         Dim Y As Integer = DataGridView八綱弁証禁忌検索結果.CurrentCellAddress.Y
         If Y < 0 OrElse DataGridView八綱弁証禁忌検索結果.Rows(Y).IsNewRow Then Exit Sub
 

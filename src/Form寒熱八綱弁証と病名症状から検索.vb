@@ -303,17 +303,10 @@ NEXT食品:
 
         command.CommandText = "SELECT ID, 診療科目名 FROM 診療科目データ"
         reader = command.ExecuteReader()
-        Dim I As Integer
-
-
-        Dim d診療科目名 As String
-        I = 0
 
         Do While reader.Read() = True
 
-            d診療科目名 = CStr(reader("診療科目名"))
-
-            ListBox診療科.Items.Add(d診療科目名)
+            ListBox診療科.Items.Add(CStr(reader("診療科目名")))
 
 
         Loop
@@ -478,7 +471,6 @@ NEXT食品:
     End Sub
 
     Private Sub ListBox診療科_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox診療科.SelectedIndexChanged
-        Dim I As Integer
 
         GroupBox病名症状.Visible = True
         ComboBox病名1.Items.Clear()
@@ -499,8 +491,6 @@ NEXT食品:
 
         reader = command.ExecuteReader()
 
-        I = 0
-
         Do While reader.Read() = True
 
             ComboBox病名1.Items.Add(reader("登録病名"))
@@ -515,8 +505,6 @@ NEXT食品:
         command.CommandText = "SELECT ID, 登録症状 FROM 症状登録データ where  診療科ID = " & ListBox診療科.SelectedIndex + 1
 
         reader = command.ExecuteReader()
-
-        I = 0
 
         Do While reader.Read() = True
 
@@ -628,8 +616,6 @@ NEXT食品:
         command.CommandText = "SELECT ID, 食品名, 検索, 性味, 禁忌弁証名 FROM 食材データ ORDER BY 食材の大まかな分類"
         reader = command.ExecuteReader()
 
-        Dim W禁忌弁証名 As String
-
 ' Jumping back to this label re-runs reader.Read(), so each GoTo below moves on to the next food,
 ' and K keeps its count. A food therefore gets at most one row, and the cold/heat test runs first,
 ' so a food that fails both tests is shown as 寒熱不適 only.
@@ -691,7 +677,6 @@ Check寒熱禁忌Next食品:
             For I = 0 To J - 1
                 ' A food whose 禁忌弁証名 is blank is never flagged here. Otherwise the first checked
                 ' pattern found in it flags the food.
-                W禁忌弁証名 = GF(reader("禁忌弁証名"))
                 If GF(reader("禁忌弁証名")) <> "" Then
                     If InStr(reader("禁忌弁証名"), 八綱弁証(I)) > 0 Then
                         DataGridView禁忌に値を登録(K, "弁証不適")
@@ -717,9 +702,8 @@ Check寒熱禁忌Next食品:
 
     Private Sub DataGridView八綱弁証禁忌検索結果_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView八綱弁証禁忌検索結果.CellClick
 
-        Dim X, Y As Integer
+        Dim Y As Integer
 
-        X = DataGridView八綱弁証禁忌検索結果.CurrentCellAddress.X
         ' Column 4 is Column禁忌ID in designer order. Reordering the grid columns would change which
         ' food opens.
         Y = DataGridView八綱弁証禁忌検索結果.CurrentCellAddress.Y
@@ -734,9 +718,8 @@ Check寒熱禁忌Next食品:
 
 
     Private Sub DataGridView病名症状検索結果_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView病名症状検索結果.CellClick
-        Dim X, Y As Integer
+        Dim Y As Integer
 
-        X = DataGridView病名症状検索結果.CurrentCellAddress.X
         ' Column 6 is Column病人ID in designer order.
         Y = DataGridView病名症状検索結果.CurrentCellAddress.Y
         If Y < 0 OrElse DataGridView病名症状検索結果.Rows(Y).IsNewRow Then Exit Sub
@@ -752,7 +735,7 @@ Check寒熱禁忌Next食品:
 
     Private Sub Button食材名リストの印刷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button食材名リストの印刷.Click
 
-        Dim I, J, K As Integer
+        Dim I, J As Integer
         Dim W弁証名1, W弁証名2 As String
         Dim W病名症状 As String
         W弁証名1 = ""
@@ -845,36 +828,36 @@ Check寒熱禁忌Next食品:
         g食材指導箋弁証と病名症状から.GroupBox2.Width = g食材指導箋弁証と病名症状から.Label弁証名.Width + 35
 
         W病名症状 = ""
-        If ComboBox病名1.Text.ToString <> "" Then
-            W病名症状 = ComboBox病名1.Text.ToString
+        If ComboBox病名1.Text <> "" Then
+            W病名症状 = ComboBox病名1.Text
         End If
-        If ComboBox病名2.Text.ToString <> "" Then
+        If ComboBox病名2.Text <> "" Then
             If W病名症状 = "" Then
-                W病名症状 = ComboBox病名2.Text.ToString
+                W病名症状 = ComboBox病名2.Text
             Else
-                W病名症状 = W病名症状 & "･" & ComboBox病名2.Text.ToString
+                W病名症状 = W病名症状 & "･" & ComboBox病名2.Text
             End If
         End If
-        If ComboBox症状1.Text.ToString <> "" Then
+        If ComboBox症状1.Text <> "" Then
             If W病名症状 = "" Then
-                W病名症状 = ComboBox症状1.Text.ToString
+                W病名症状 = ComboBox症状1.Text
             Else
-                W病名症状 = W病名症状 & "･" & ComboBox症状1.Text.ToString
+                W病名症状 = W病名症状 & "･" & ComboBox症状1.Text
             End If
         End If
-        If ComboBox症状2.Text.ToString <> "" Then
+        If ComboBox症状2.Text <> "" Then
             If W病名症状 = "" Then
-                W病名症状 = ComboBox症状2.Text.ToString
+                W病名症状 = ComboBox症状2.Text
             Else
-                W病名症状 = W病名症状 & "･" & ComboBox症状2.Text.ToString
+                W病名症状 = W病名症状 & "･" & ComboBox症状2.Text
             End If
         End If
 
-        If ComboBox症状3.Text.ToString <> "" Then
+        If ComboBox症状3.Text <> "" Then
             If W病名症状 = "" Then
-                W病名症状 = ComboBox症状3.Text.ToString
+                W病名症状 = ComboBox症状3.Text
             Else
-                W病名症状 = W病名症状 & "･" & ComboBox症状3.Text.ToString
+                W病名症状 = W病名症状 & "･" & ComboBox症状3.Text
             End If
         End If
 

@@ -438,7 +438,6 @@ Partial Public Class Form食材データの登録_訂正削除
         Dim rtn As Integer
 
         Dim iRowNo As Integer
-        Dim iColumnNo2 As Integer
         ' Height 269 is the collapsed layout set in Load. Any other height on tab 1 means an edit
         ' form is already open, so the user is asked before it is overwritten.
         If Me.Height <> 269 And TabControl処理選択.SelectedIndex = 1 Then
@@ -453,7 +452,6 @@ Partial Public Class Form食材データの登録_訂正削除
         ' tab.
         TabControl処理選択.SelectedIndex = 1
 
-        iColumnNo2 = DataGridView食材データ参考表示.CurrentCellAddress.X
         ' The clicked row: a header click gives -1, while the current cell would still be the
         ' previously clicked row.
         iRowNo = e.RowIndex
@@ -465,7 +463,7 @@ Partial Public Class Form食材データの登録_訂正削除
 
         ' The edit fields are filled from grid columns 0 to 8 in the same order they were loaded. An
         ' empty (NULL) field reads as blank through GF.
-        TextBox変更食材名.Text = CStr(DataGridView食材データ参考表示(0, iRowNo).Value)
+        TextBox変更食材名.Text = DataGridView食材データ参考表示(0, iRowNo).Value
         Me.Button大まか分類変更.Text = DataGridView食材データ参考表示(0, iRowNo).Value + "の、おおまかな分類を変更"
 
         TextBox更新性味.Text = GF(DataGridView食材データ参考表示(1, iRowNo).Value)

@@ -45,7 +45,7 @@ Public Class 病名_症状登録
         ' the department ID in 診療科No(i).
         While reader.Read()
             ComboBox診療科目.Items.Add(reader("診療科目名"))
-            診療科No(I) = CInt(reader("ID"))
+            診療科No(I) = reader("ID")
             I = I + 1
 
         End While
@@ -147,8 +147,6 @@ Public Class 病名_症状登録
             'コマンドオブジェクト生成
             command = cn.CreateCommand()
 
-            診療科No(I).ToString()
-
             command.CommandText = _
                     "INSERT INTO 病名登録データ" & _
                     "(診療科ID, 登録病名) " & _
@@ -206,8 +204,6 @@ Public Class 病名_症状登録
 
             'コマンドオブジェクト生成
             command = cn.CreateCommand()
-
-            診療科No(I).ToString()
 
             command.CommandText = _
                     "INSERT INTO 症状登録データ" & _

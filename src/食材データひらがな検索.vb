@@ -69,7 +69,6 @@ Partial Public Class 食材データひらがな検索
     Private Sub DataGridViewひらがな検索結果表示_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewひらがな検索結果表示.CellClick
         GroupBox個別食材データ表示.Visible = True
 
-        Dim nColumn As Integer = Me.DataGridViewひらがな検索結果表示.CurrentCellAddress.X
         Dim nRow As Integer = Me.DataGridViewひらがな検索結果表示.CurrentCellAddress.Y
 
         ' CurrentCellAddress.Y is -1 when there is no current cell, for example after a header

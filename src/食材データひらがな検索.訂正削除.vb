@@ -160,7 +160,6 @@ Partial Public Class 食材データひらがな検索
     End Sub
 
     Private Sub Buttonデータを保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonデータを保存.Click
-        Dim ex As Exception
         すべての編集を閉じる()    '表示していた編集画面を閉じる
 
         ' The first click after the form opens only closes the editors and sets this flag to
@@ -223,7 +222,7 @@ Partial Public Class 食材データひらがな検索
                 command.Dispose()
                 cn.Dispose()
                 MsgBox(Label変更食材名.Text & "の変更を登録しました。")
-            Catch ex
+            Catch ex As Exception
                 MessageBox.Show(ex.Message, "エラー")
                 cn.Close()
                 Exit Sub
