@@ -483,8 +483,8 @@ NextInStanceOfWhile:
             '弁証禁忌の選択
             For I = 0 To aryNum - 1
 
-                ' A row whose 禁忌弁証名 reads as empty through GF is never flagged for a pattern.
-                If GF(reader("禁忌弁証名")) <> "" Then
+                ' A row whose 禁忌弁証名 is empty or NULL is never flagged for a pattern.
+                If BlankIfNull(reader("禁忌弁証名")) <> "" Then
                     ' The first checked pattern found flags the food and moves on, so a food
                     ' matching several patterns still takes one row.
                     If InStr(reader("禁忌弁証名"), strArray(I)) > 0 Then

@@ -240,25 +240,25 @@ NEXT食品:
             登録症状3 = ComboBox症状3.Text
         End If
 
-        If InStr(GF(reader("適応病名")), 登録病名1) > 0 Or InStr(GF(reader("適応病名")), 登録病名2) > 0 Or
-           InStr(GF(reader("適応症状")), 登録症状1) > 0 Or InStr(GF(reader("適応症状")), 登録症状2) > 0 Or InStr(GF(reader("適応症状")), 登録症状3) > 0 Then
+        If InStr(BlankIfNull(reader("適応病名")), 登録病名1) > 0 Or InStr(BlankIfNull(reader("適応病名")), 登録病名2) > 0 Or
+           InStr(BlankIfNull(reader("適応症状")), 登録症状1) > 0 Or InStr(BlankIfNull(reader("適応症状")), 登録症状2) > 0 Or InStr(BlankIfNull(reader("適応症状")), 登録症状3) > 0 Then
 
             ' The matched names are joined with a space for display. For example, if only 病名2
             ' matches, the cell gets the leading space plus 病名2.
-            If InStr(GF(reader("適応病名")), 登録病名1) > 0 Then
+            If InStr(BlankIfNull(reader("適応病名")), 登録病名1) > 0 Then
                 登録病名0 = 登録病名1
             End If
-            If InStr(GF(reader("適応病名")), 登録病名2) > 0 Then
+            If InStr(BlankIfNull(reader("適応病名")), 登録病名2) > 0 Then
                 登録病名0 = 登録病名0 & " " & 登録病名2
             End If
 
-            If InStr(GF(reader("適応症状")), 登録症状1) > 0 Then
+            If InStr(BlankIfNull(reader("適応症状")), 登録症状1) > 0 Then
                 登録症状a = 登録症状1
             End If
-            If InStr(GF(reader("適応症状")), 登録症状2) > 0 Then
+            If InStr(BlankIfNull(reader("適応症状")), 登録症状2) > 0 Then
                 登録症状a = 登録症状a & " " & 登録症状2
             End If
-            If InStr(GF(reader("適応症状")), 登録症状3) > 0 Then
+            If InStr(BlankIfNull(reader("適応症状")), 登録症状3) > 0 Then
                 登録症状a = 登録症状a & " " & 登録症状3
             End If
 
@@ -677,7 +677,7 @@ Check寒熱禁忌Next食品:
             For I = 0 To J - 1
                 ' A food whose 禁忌弁証名 is blank is never flagged here. Otherwise the first checked
                 ' pattern found in it flags the food.
-                If GF(reader("禁忌弁証名")) <> "" Then
+                If BlankIfNull(reader("禁忌弁証名")) <> "" Then
                     If InStr(reader("禁忌弁証名"), 八綱弁証(I)) > 0 Then
                         DataGridView禁忌に値を登録(K, "弁証不適")
                         K = K + 1

@@ -462,23 +462,23 @@ Partial Public Class Form食材データの登録_訂正削除
         End If
 
         ' The edit fields are filled from grid columns 0 to 8 in the same order they were loaded. An
-        ' empty (NULL) field reads as blank through GF.
+        ' empty (NULL) field reads as blank through BlankIfNull.
         TextBox変更食材名.Text = DataGridView食材データ参考表示(0, iRowNo).Value
         Me.Button大まか分類変更.Text = DataGridView食材データ参考表示(0, iRowNo).Value + "の、おおまかな分類を変更"
 
-        TextBox更新性味.Text = GF(DataGridView食材データ参考表示(1, iRowNo).Value)
-        TextBox更新経絡.Text = GF(DataGridView食材データ参考表示(2, iRowNo).Value)
-        TextBox変更食品機能.Text = GF(DataGridView食材データ参考表示(3, iRowNo).Value)
-        TextBox変更適応弁証名.Text = GF(DataGridView食材データ参考表示(4, iRowNo).Value)
-        TextBox変更適応病名.Text = GF(DataGridView食材データ参考表示(5, iRowNo).Value)
-        TextBox変更適応症状.Text = GF(DataGridView食材データ参考表示(6, iRowNo).Value)
-        TextBox変更禁忌弁証名.Text = GF(DataGridView食材データ参考表示(7, iRowNo).Value)
-        TextBox変更注意点.Text = GF(DataGridView食材データ参考表示(8, iRowNo).Value)
+        TextBox更新性味.Text = BlankIfNull(DataGridView食材データ参考表示(1, iRowNo).Value)
+        TextBox更新経絡.Text = BlankIfNull(DataGridView食材データ参考表示(2, iRowNo).Value)
+        TextBox変更食品機能.Text = BlankIfNull(DataGridView食材データ参考表示(3, iRowNo).Value)
+        TextBox変更適応弁証名.Text = BlankIfNull(DataGridView食材データ参考表示(4, iRowNo).Value)
+        TextBox変更適応病名.Text = BlankIfNull(DataGridView食材データ参考表示(5, iRowNo).Value)
+        TextBox変更適応症状.Text = BlankIfNull(DataGridView食材データ参考表示(6, iRowNo).Value)
+        TextBox変更禁忌弁証名.Text = BlankIfNull(DataGridView食材データ参考表示(7, iRowNo).Value)
+        TextBox変更注意点.Text = BlankIfNull(DataGridView食材データ参考表示(8, iRowNo).Value)
 
         ' The database ID is kept in a label and is not user-editable. It ties the edit tab to the
         ' stored record.
         LabelDataBaseID.Text = DataGridView食材データ参考表示(9, iRowNo).Value
-        TextBox更新検索平仮名.Text = GF(DataGridView食材データ参考表示(10, iRowNo).Value)
+        TextBox更新検索平仮名.Text = BlankIfNull(DataGridView食材データ参考表示(10, iRowNo).Value)
         Labelおおまか分類表示.Text = ListBox食材のおおまかな分類.Text
         Me.Height = 765
 

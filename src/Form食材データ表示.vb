@@ -14,17 +14,17 @@ Public Class Form食材データ表示
         Label食品名.Text = reader("食品名")
         Label性味.Text = reader("性味")
         ' "未入力" is the unfilled-field value and shows as blank, as for each later field; an empty
-        ' (NULL) field reads as blank through GF.
+        ' (NULL) field reads as blank through BlankIfNull.
         If Label性味.Text = "未入力" Then Label性味.Text = ""
-        Label経絡.Text = GF(reader("経絡"))
+        Label経絡.Text = BlankIfNull(reader("経絡"))
         If Label経絡.Text = "未入力" Then Label経絡.Text = ""
-        TextBox食品機能.Text = GF(reader("食品機能"))
+        TextBox食品機能.Text = BlankIfNull(reader("食品機能"))
         If TextBox食品機能.Text = "未入力" Then TextBox食品機能.Text = ""
-        Label適応弁証名.Text = GF(reader("適応弁証名"))
+        Label適応弁証名.Text = BlankIfNull(reader("適応弁証名"))
         If Label適応弁証名.Text = "未入力" Then Label適応弁証名.Text = ""
-        Label禁忌弁証名.Text = GF(reader("禁忌弁証名"))
+        Label禁忌弁証名.Text = BlankIfNull(reader("禁忌弁証名"))
         If Label禁忌弁証名.Text = "未入力" Then Label禁忌弁証名.Text = ""
-        TextBox注意点.Text = GF(reader("注意点"))
+        TextBox注意点.Text = BlankIfNull(reader("注意点"))
         If TextBox注意点.Text = "未入力" Then TextBox注意点.Text = ""
 
         cn.Close()

@@ -40,7 +40,7 @@ Module Module薬膳食材検索
     ''' <summary>
     ''' A column value as text; NULL reads as "".
     ''' </summary>
-    Public Function GF(ByVal value As Object) As String
+    Public Function BlankIfNull(ByVal value As Object) As String
         If IsDBNull(value) Then Return ""
         Return value
     End Function

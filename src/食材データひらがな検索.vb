@@ -72,7 +72,7 @@ Partial Public Class 食材データひらがな検索
         Dim nRow As Integer = Me.DataGridViewひらがな検索結果表示.CurrentCellAddress.Y
 
         ' CurrentCellAddress.Y is -1 when there is no current cell, for example after a header
-        ' click. An empty (NULL) field reads as blank through GF.
+        ' click. An empty (NULL) field reads as blank through BlankIfNull.
         If nRow < 0 Then
             Exit Sub
         End If
@@ -84,21 +84,21 @@ Partial Public Class 食材データひらがな検索
         Label性味.Text = DataGridViewひらがな検索結果表示.Item(1, nRow).Value
         Button性味.Left = Label性味.Left + Label性味.Width + 5
 
-        Label経絡.Text = GF(DataGridViewひらがな検索結果表示.Item(2, nRow).Value)
+        Label経絡.Text = BlankIfNull(DataGridViewひらがな検索結果表示.Item(2, nRow).Value)
         Button経絡.Left = Label経絡.Left + Label経絡.Width + 5
 
-        TextBox食品機能.Text = GF(DataGridViewひらがな検索結果表示.Item(3, nRow).Value)
+        TextBox食品機能.Text = BlankIfNull(DataGridViewひらがな検索結果表示.Item(3, nRow).Value)
 
-        Label適応弁証名.Text = GF(DataGridViewひらがな検索結果表示.Item(4, nRow).Value)
+        Label適応弁証名.Text = BlankIfNull(DataGridViewひらがな検索結果表示.Item(4, nRow).Value)
         Button適応弁証名.Left = Label適応弁証名.Left + Label適応弁証名.Width + 5
 
-        Label適応病名.Text = GF(DataGridViewひらがな検索結果表示.Item(5, nRow).Value)
-        Label適応症状.Text = GF(DataGridViewひらがな検索結果表示.Item(6, nRow).Value)
+        Label適応病名.Text = BlankIfNull(DataGridViewひらがな検索結果表示.Item(5, nRow).Value)
+        Label適応症状.Text = BlankIfNull(DataGridViewひらがな検索結果表示.Item(6, nRow).Value)
 
-        Label禁忌弁証名.Text = GF(DataGridViewひらがな検索結果表示.Item(7, nRow).Value)
+        Label禁忌弁証名.Text = BlankIfNull(DataGridViewひらがな検索結果表示.Item(7, nRow).Value)
         Button禁忌弁証名.Left = Label禁忌弁証名.Left + Label禁忌弁証名.Width + 5
 
-        TextBox注意点.Text = GF(DataGridViewひらがな検索結果表示.Item(8, nRow).Value)
+        TextBox注意点.Text = BlankIfNull(DataGridViewひらがな検索結果表示.Item(8, nRow).Value)
 
         LabelDataBaseID.Text = DataGridViewひらがな検索結果表示.Item(9, nRow).Value
         Label検索平仮名.Text = DataGridViewひらがな検索結果表示.Item(10, nRow).Value
