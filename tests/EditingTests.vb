@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 9 to 11: correcting and deleting foods found by hiragana, registering new foods, and
+''' Correcting and deleting foods found by hiragana, registering new foods, and
 ''' registering disease and symptom terms, each started from the start window's menu 食材データ編集.
 ''' </summary>
 Public Class EditingTests
@@ -49,7 +49,7 @@ Public Class EditingTests
     End Sub
 
     <Fact>
-    Public Sub Job9_HiraganaFindsFoodsWhoseFieldsAreCorrectedThroughTheirEditorsSavedAndDeleted()
+    Public Sub HiraganaFindsFoodsWhoseFieldsAreCorrectedThroughTheirEditorsSavedAndDeleted()
         NewDatabase(Foods & "UPDATE 食材データ SET 食品機能 = NULL, 注意点 = NULL WHERE ID = 6;")
         Dim search = HiraganaSearch("だい")
         Assert.Equal({"ダイコン|野菜類", "ダイズ|豆類"}, Column(search.DataGridViewひらがな検索結果表示, 0).Zip(Column(search.DataGridViewひらがな検索結果表示, 11), Function(name, group) name & "|" & group).OrderBy(Function(row) row))
@@ -105,7 +105,7 @@ Public Class EditingTests
     End Sub
 
     <Fact>
-    Public Sub Job10_NewFoodIsEnteredThroughItsEditorsAndInsertedWithTheNextId()
+    Public Sub NewFoodIsEnteredThroughItsEditorsAndInsertedWithTheNextId()
         NewDatabase(Terms & Food(3, "ダイズ", "平･甘", "気虚") & Food(7, "リンゴ", "涼･甘", "陰虚"))
         Dim entry = NewFood("カブ", "かぶ", 5)
 
@@ -144,7 +144,7 @@ Public Class EditingTests
     End Sub
 
     <Fact>
-    Public Sub Job11_DiseaseAndSymptomAreStoredUnderTheChosenDepartmentAndOfferedToTheSearch()
+    Public Sub DiseaseAndSymptomAreStoredUnderTheChosenDepartmentAndOfferedToTheSearch()
         NewDatabase()
         StartWindow().病名症状検索用語登録ToolStripMenuItem.PerformClick()
         clone病名_症状登録.ComboBox診療科目.SelectedIndex = 3

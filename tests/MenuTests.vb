@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 7, 8, 12 and 13: the start window's menus 薬膳の実践 and ヘルプ.
+''' The start window's menus 薬膳の実践 and ヘルプ.
 ''' </summary>
 Public Class MenuTests
     Implements IDisposable
@@ -13,7 +13,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Job7_EachAdviceItemShowsItsOwnNote()
+    Public Sub EachAdviceItemShowsItsOwnNote()
         Dim start = StartWindow()
         Dim notes As New Dictionary(Of ToolStripMenuItem, String) From {
             {start.本来の薬膳ToolStripMenuItem, "一つの食材で何に効くかを論じることは"},
@@ -30,7 +30,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Job8_WebVersionShowsItsNoteThenStartsExplorerWithTheAddress()
+    Public Sub WebVersionShowsItsNoteThenStartsExplorerWithTheAddress()
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         Dim record As String = IO.Path.Combine(folder, "address")
@@ -49,7 +49,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Job12_ReferencesOpensItsWindowWithTheSources()
+    Public Sub ReferencesOpensItsWindowWithTheSources()
         StartWindow().内容CToolStripMenuItem.PerformClick()
 
         Assert.True(clone参考文献.Visible)
@@ -58,7 +58,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Job13_VersionShowsTheVersionNote()
+    Public Sub VersionShowsTheVersionNote()
         Dim shown = Messages(Sub() StartWindow().バージョン情報AToolStripMenuItem.PerformClick())
 
         Assert.Equal({"Ver 3.0" & vbCrLf & vbCrLf & "食材データは、Ver 2.0"}, shown)

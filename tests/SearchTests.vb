@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 2 to 6: the two searches, the food detail window and the guidance sheets, each started from
+''' The two searches, the food detail window and the guidance sheets, each started from
 ''' the start window as a user starts it.
 ''' </summary>
 Public Class SearchTests
@@ -42,7 +42,7 @@ Public Class SearchTests
     End Function
 
     <Fact>
-    Public Sub Job2_PatternSearchListsSuitableFoodsAndFoodsToReduceWithTheirReason()
+    Public Sub PatternSearchListsSuitableFoodsAndFoodsToReduceWithTheirReason()
         NewDatabase(Mixed)
 
         Dim search = PatternSearch("寒", "気虚")
@@ -53,7 +53,7 @@ Public Class SearchTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ClickingAResultRowShowsThatFoodWithUnfilledFieldsBlank()
+    Public Sub ClickingAResultRowShowsThatFoodWithUnfilledFieldsBlank()
         NewDatabase(Mixed & "UPDATE 食材データ SET 食品機能 = NULL, 注意点 = NULL WHERE ID = 1;")
         Dim search = PatternSearch("寒", "気虚")
         clone食材データ表示 = Nothing
@@ -74,7 +74,7 @@ Public Class SearchTests
     End Sub
 
     <Fact>
-    Public Sub Job4_PatternSheetShowsTheDiagnosisAndBothListsAndPrints()
+    Public Sub PatternSheetShowsTheDiagnosisAndBothListsAndPrints()
         NewDatabase(Mixed)
         PatternSearch("寒", "陽虚･気虚").Button食材名リストの印刷.PerformClick()
 
@@ -88,7 +88,7 @@ Public Class SearchTests
     End Sub
 
     <Fact>
-    Public Sub Job5_DiseaseSearchListsTheFoodsWhoseDiseaseOrSymptomMatches()
+    Public Sub DiseaseSearchListsTheFoodsWhoseDiseaseOrSymptomMatches()
         NewDatabase(Terms & Food(1, "ダイコン", "涼･甘", "気虚", 適応病名:="高血圧") & Food(2, "ショウガ", "微温･辛", "気虚", 適応症状:="冷え･悪寒") &
                     Food(3, "キャベツ", "平･甘", "気虚", 適応病名:="胃炎") & Food(4, "ゴボウ", "寒･苦", "気虚", 禁忌弁証名:="気虚", 適応病名:="高血圧") &
                     "UPDATE 食材データ SET 適応症状 = NULL WHERE ID = 1; UPDATE 食材データ SET 適応病名 = NULL WHERE ID = 2;")
@@ -124,7 +124,7 @@ Public Class SearchTests
     End Sub
 
     <Fact>
-    Public Sub Job6_DiseaseSheetShowsTheDiagnosisTheTermsAndBothListsAndPrints()
+    Public Sub DiseaseSheetShowsTheDiagnosisTheTermsAndBothListsAndPrints()
         NewDatabase(Terms & Food(1, "ダイコン", "涼･甘", "気虚", 適応病名:="高血圧") & Food(2, "ゴボウ", "寒･苦", "気虚", 禁忌弁証名:="気虚"))
         DiseaseSearch("温", "気虚", True, True).Button食材名リストの印刷.PerformClick()
 

@@ -1,7 +1,7 @@
 Public Class StartTests
 
     <Fact>
-    Public Sub Job1_ProgramStartsOnTheStartWindowWithItsMenuAndSearchButtons()
+    Public Sub ProgramStartsOnTheStartWindowWithItsMenuAndSearchButtons()
         NewDatabase()
         Dim shown As New List(Of String)
         Dim watch As New Timer With {.Interval = 100}
